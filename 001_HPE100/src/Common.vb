@@ -3,17 +3,17 @@ Option Compare Text
 Imports System.Xml
 Imports NorleNix
 
-Module Common
+Partial Public Class Common
 
 
-    Public writePicFunc As Boolean = False
+    Public Shared writePicFunc As Boolean = False
     ''' <summary>
     ''' While True, a too-low host version is reported on the next module read.
     ''' </summary>
-    Public tipProductVerLow As Boolean = True
-    Public Tmr_Rxd_Flag As Boolean
+    Public Shared tipProductVerLow As Boolean = True
+    Public Shared Tmr_Rxd_Flag As Boolean
 
-    Public Function LoadConfigsName(ByVal FileName As String) As String
+    Public Shared Function LoadConfigsName(ByVal FileName As String) As String
 
         Dim xmlDocument As XmlDocument
 
@@ -59,7 +59,7 @@ Module Common
 
 
 
-    Public Function ReadWriteData(ByVal Addr As Byte, ByVal FunNum As Byte, ByVal StartAddr As UInt16, ByVal DataLeng As UInt16, Optional ByVal ByteNum As UInt16 = 0, _
+    Public Shared Function ReadWriteData(ByVal Addr As Byte, ByVal FunNum As Byte, ByVal StartAddr As UInt16, ByVal DataLeng As UInt16, Optional ByVal ByteNum As UInt16 = 0, _
                              Optional ByVal BarValueStart As Integer = -1, Optional ByVal BarValueEnd As Integer = 100) As Boolean
         Dim CurrentBarValue As Integer
         Dim ComData() As Byte
@@ -339,7 +339,7 @@ L1:
     ''' This is the Modbus CRC-16. It starts from FFFF in CRCH:CRCL and uses the reflected
     ''' polynomial A001, split as A0 in the high byte and 01 in the low byte.
     ''' </summary>
-    Public Sub Calc_CRC(ByVal Va As Byte)
+    Public Shared Sub Calc_CRC(ByVal Va As Byte)
         Dim i As Integer
 
         CRCL = CRCL Xor Va
@@ -358,18 +358,18 @@ L1:
     ''' <summary>
     ''' Shifts the 16-bit value VH:VL right by one, moving the low bit of VH into the top of VL.
     ''' </summary>
-    Public Sub ShiftR(ByRef VH As Byte, ByRef VL As Byte)
+    Public Shared Sub ShiftR(ByRef VH As Byte, ByRef VL As Byte)
         VL = VL \ 2
         If (VH And &H1) = 1 Then VL = VL Or &H80
         VH = VH \ 2
     End Sub
 
 
-    Public WithEvents Tmr_Rxd As New Timers.Timer
+    Public Shared WithEvents Tmr_Rxd As New Timers.Timer
     ''' <summary>
     ''' This runs on a thread-pool thread and only sets a flag that the polling loop reads.
     ''' </summary>
-    Public Sub Tmr_Rxd_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tmr_Rxd.Elapsed
+    Public Shared Sub Tmr_Rxd_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tmr_Rxd.Elapsed
         Tmr_Rxd_Flag = True
         Tmr_Rxd.Enabled = False
 
@@ -378,7 +378,7 @@ L1:
     ''' <summary>
     ''' Reads the bits as two's complement, so 4294967295 becomes -1.
     ''' </summary>
-    Public Function Cint32(ByVal Data As UInt32) As Integer
+    Public Shared Function Cint32(ByVal Data As UInt32) As Integer
         If Data >= 2147483648.0# Then
             Return Data - 4294967296.0#
         Else
@@ -389,7 +389,7 @@ L1:
     ''' <summary>
     ''' 65535 becomes -1, and 32767 stays as it is.
     ''' </summary>
-    Public Function Cint16(ByVal Data As UInt16) As Int16
+    Public Shared Function Cint16(ByVal Data As UInt16) As Int16
         If Data >= 32768 Then
             Return Data - 65536
         Else
@@ -400,7 +400,7 @@ L1:
     ''' <summary>
     ''' -1 becomes 65535.
     ''' </summary>
-    Public Function Cuint16(ByVal Data As Int16) As UInt16
+    Public Shared Function Cuint16(ByVal Data As Int16) As UInt16
         If Data < 0 Then
             Return 65536 + Data
         Else
@@ -410,7 +410,7 @@ L1:
     ''' <summary>
     ''' 小数点位数计算
     ''' </summary>
-    Public Function Calc_Current(ByVal Data As UInt16) As String
+    Public Shared Function Calc_Current(ByVal Data As UInt16) As String
         ' The top bit selects the scale. 1234 gives "12.34", while 33002 (32768 + 1234) gives
         ' "123.4".
         If Data < 32768 Then
@@ -419,7 +419,7 @@ L1:
             Return Format(CInt(Data And 32767) / 10.0#, "0.0")
         End If
     End Function
-    Public Function BitState(ByVal Data As UInt16, ByVal D As UInt16) As Boolean
+    Public Shared Function BitState(ByVal Data As UInt16, ByVal D As UInt16) As Boolean
         ' Mod binds tighter than the shift and And is applied last, so this tests bit D Mod 16.
         Return IIf(CInt(Data >> D Mod 16 And 1) = 1, True, False)
     End Function
@@ -427,7 +427,7 @@ L1:
     ''' Fewer decimals are shown as the value grows. 999 gives "9.99", 1234 gives "12.3" and 12345
     ''' gives "123".
     ''' </summary>
-    Public Function Calc_Point(ByVal Data As UInt16) As String
+    Public Shared Function Calc_Point(ByVal Data As UInt16) As String
         If Data <= 999 Then
             Return Format(Data / 100, "0.00")
         End If
@@ -443,7 +443,7 @@ L1:
     ''' Zero parts are left out and the result ends with a space, so 1501 gives "1d 1h 1min ".
     ''' Negative input gives an empty string.
     ''' </summary>
-    Public Function DisplayTime_min(mins As Integer) As String
+    Public Shared Function DisplayTime_min(mins As Integer) As String
         If mins = 0 Then Return "0min"
         Dim minutes = mins Mod 60
         Dim hours = mins \ 60 Mod 24
@@ -457,7 +457,7 @@ L1:
     ''' <summary>
     ''' 90061 gives "1d 1h 1min 1s ".
     ''' </summary>
-    Public Function DisplayTime_sec(secs As Integer) As String
+    Public Shared Function DisplayTime_sec(secs As Integer) As String
         If secs = 0 Then Return "0s"
         Dim seconds = secs Mod 60
         Dim minutes = secs \ 60 Mod 60
@@ -470,7 +470,7 @@ L1:
         If minutes > 0 Then DisplayTime_sec &= minutes & "min "
         If seconds > 0 Then DisplayTime_sec &= seconds & "s "
     End Function
-    Public Function GetDisplayStr(ByVal Str_C() As String, ByVal Str_TW() As String, ByVal Str_E() As String, ByVal Index As Integer)
+    Public Shared Function GetDisplayStr(ByVal Str_C() As String, ByVal Str_TW() As String, ByVal Str_E() As String, ByVal Index As Integer)
         ' The index is checked only against the Chinese array, so the other two must be at least
         ' as long.
         If Index > Str_C.Length - 1 Then
@@ -487,7 +487,7 @@ L1:
     End Function
 
 
-    Public Sub SetCombobox_DroplistWidth(ByVal Com As ComboBox)
+    Public Shared Sub SetCombobox_DroplistWidth(ByVal Com As ComboBox)
         ' The search starts from the current width, so the drop-down never narrows.
         Dim MaxWidth As Short = Com.DropDownWidth
         Dim Width As Int16 = 0
@@ -518,7 +518,7 @@ L1:
     ''' Each byte becomes a space and two uppercase hex digits, so {1, &amp;HAB} gives " 01 AB".
     ''' Nothing or an empty array gives "".
     ''' </summary>
-    Public Function ByteArray2HexString(ByVal data() As Byte) As String
+    Public Shared Function ByteArray2HexString(ByVal data() As Byte) As String
 
         Dim aDigit As Byte
         Dim aStr As String = ""
@@ -538,7 +538,7 @@ L1:
         ByteArray2HexString = aStr
     End Function
 
-    Public Function ReadMoudleInfo() As Boolean
+    Public Shared Function ReadMoudleInfo() As Boolean
         Dim Tmpstr As String
         Dim i As Int16
 
@@ -641,7 +641,7 @@ L1:
     ''' 强制输入框内字符不超过一定字节数
     ''' </summary>
     ''' <param name="MaxByte">计算字节总数</param>
-    Public Sub ChkTxtMaxByte(ByVal sender As Object, Optional ByVal MaxByte As Integer = 20)
+    Public Shared Sub ChkTxtMaxByte(ByVal sender As Object, Optional ByVal MaxByte As Integer = 20)
         Dim i As Integer
         Dim LenTmp As Integer
         ' Bytes are counted in the system default ANSI code page, where one character can take two
@@ -664,7 +664,7 @@ L1:
         sender.SelectionStart = sender.Text.Length
     End Sub
 
-    Public Function Info(ByVal inftxt As ParaSet.info_Text) As String
+    Friend Shared Function Info(ByVal inftxt As ParaSet.info_Text) As String
         If NorleNix.Common.Language = _Language.Chinese Then
             Return ParaSet.info_Text_C(inftxt)
         ElseIf NorleNix.Common.Language = _Language.ChineseTW Then
@@ -674,4 +674,4 @@ L1:
             Return ParaSet.info_Text_E(inftxt)
         End If
     End Function
-End Module
+End Class

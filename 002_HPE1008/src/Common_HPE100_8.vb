@@ -1,12 +1,12 @@
 Imports System.Text
-Imports NorleNix.Common
-
-
+Imports HPE100.Common
 Module Common_HPE100_8
     Public Enum ReadPWResult
         通讯失败
         密码正确
         密码错误
+        _Timeout = 通讯失败
+        _Cancel = 密码错误
     End Enum
     Public Delegate Sub Clear_EventEventHandler()
     Public Delegate Sub ReadEventOneEventHandler() '读取一条事件
@@ -880,7 +880,7 @@ Error_Handler:
                 ' capacities in 0.01 Ah.
                 EventRecord(Count - 1).EventVolt = Format(InData(9) / 100, "0.00") & "V"
                 ' Register 11 is passed as the high word and register 10 as the low word.
-                EventRecord(Count - 1).EventCurrent = Format(NorleNix.SharedFun.CU16toInt32(InData(11), InData(10), False) / 100, "0.00") & "A"
+                EventRecord(Count - 1).EventCurrent = Format(Common_HPE100_8.CU16toInt32(InData(11), InData(10), False) / 100, "0.00") & "A"
                 EventRecord(Count - 1).EventSOC = Format(InData(12) / 10, "0.0") & "%"
                 EventRecord(Count - 1).EventSOH = Format(InData(13) / 10, "0.0") & "%"
                 EventRecord(Count - 1).EventLeft = Format(InData(14) / 100, "0.00") & "Ah"
@@ -890,8 +890,8 @@ Error_Handler:
                 EventRecord(Count - 1).EventMinV = InData(18) & "mV"
                 EventRecord(Count - 1).EventMaxNum = InData(19)
                 EventRecord(Count - 1).EventMinNum = InData(20)
-                EventRecord(Count - 1).EventMaxT = NorleNix.SharedFun.GetMonitorValue(InData(21), 1) & "℃"
-                EventRecord(Count - 1).EventMinT = NorleNix.SharedFun.GetMonitorValue(InData(22), 1) & "℃"
+                EventRecord(Count - 1).EventMaxT = Common_HPE100_8.GetMonitorValue(InData(21), 1) & "℃"
+                EventRecord(Count - 1).EventMinT = Common_HPE100_8.GetMonitorValue(InData(22), 1) & "℃"
                 EventRecord(Count - 1).EventMaxTNum = InData(23)
                 EventRecord(Count - 1).EventMinTNum = InData(24)
                 EventRecord(Count - 1).EventV1 = InData(25) & "mV"
@@ -902,15 +902,15 @@ Error_Handler:
                 EventRecord(Count - 1).EventV6 = InData(30) & "mV"
                 EventRecord(Count - 1).EventV7 = InData(31) & "mV"
                 EventRecord(Count - 1).EventV8 = InData(32) & "mV"
-                EventRecord(Count - 1).EventTemp1 = NorleNix.SharedFun.GetMonitorValue(InData(33), 1) & "℃"
-                EventRecord(Count - 1).EventTemp2 = NorleNix.SharedFun.GetMonitorValue(InData(34), 1) & "℃"
-                EventRecord(Count - 1).EventTemp3 = NorleNix.SharedFun.GetMonitorValue(InData(35), 1) & "℃"
-                EventRecord(Count - 1).EventTemp4 = NorleNix.SharedFun.GetMonitorValue(InData(36), 1) & "℃"
-                EventRecord(Count - 1).EventMOSTemp = NorleNix.SharedFun.GetMonitorValue(InData(37), 1) & "℃"
-                EventRecord(Count - 1).EventETemp = NorleNix.SharedFun.GetMonitorValue(InData(38), 1) & "℃"
-                EventRecord(Count - 1).ChargingMOS = IIf(NorleNix.SharedFun.GetMonitorValue(InData(39), -1), If(Language = _Language.Chinese, "开启", "Open"), If(Language = _Language.Chinese, "关闭", "Close"))
-                EventRecord(Count - 1).DischargeMOS = IIf(NorleNix.SharedFun.GetMonitorValue(InData(40), -1), If(Language = _Language.Chinese, "开启", "Open"), If(Language = _Language.Chinese, "关闭", "Close"))
-                EventRecord(Count - 1).HeatingState = IIf(NorleNix.SharedFun.GetMonitorValue(InData(41), -1), If(Language = _Language.Chinese, "开启", "Open"), If(Language = _Language.Chinese, "关闭", "Close"))
+                EventRecord(Count - 1).EventTemp1 = Common_HPE100_8.GetMonitorValue(InData(33), 1) & "℃"
+                EventRecord(Count - 1).EventTemp2 = Common_HPE100_8.GetMonitorValue(InData(34), 1) & "℃"
+                EventRecord(Count - 1).EventTemp3 = Common_HPE100_8.GetMonitorValue(InData(35), 1) & "℃"
+                EventRecord(Count - 1).EventTemp4 = Common_HPE100_8.GetMonitorValue(InData(36), 1) & "℃"
+                EventRecord(Count - 1).EventMOSTemp = Common_HPE100_8.GetMonitorValue(InData(37), 1) & "℃"
+                EventRecord(Count - 1).EventETemp = Common_HPE100_8.GetMonitorValue(InData(38), 1) & "℃"
+                EventRecord(Count - 1).ChargingMOS = IIf(Common_HPE100_8.GetMonitorValue(InData(39), -1), If(Language = _Language.Chinese, "开启", "Open"), If(Language = _Language.Chinese, "关闭", "Close"))
+                EventRecord(Count - 1).DischargeMOS = IIf(Common_HPE100_8.GetMonitorValue(InData(40), -1), If(Language = _Language.Chinese, "开启", "Open"), If(Language = _Language.Chinese, "关闭", "Close"))
+                EventRecord(Count - 1).HeatingState = IIf(Common_HPE100_8.GetMonitorValue(InData(41), -1), If(Language = _Language.Chinese, "开启", "Open"), If(Language = _Language.Chinese, "关闭", "Close"))
                 RaiseEvent ReadEventOne()
                 ReadHistotyNum = Count
                 ' Cancelling leaves later records at their defaults and skips the reordering
@@ -1429,5 +1429,33 @@ Error_Handler:
         End If
         Return hexString
     End Function
+
+    ''' <summary>
+    ''' 配置项中的字符串：从 start 起 count 个寄存器，每个寄存器两个字符（flag 为 False 时低字节在前），去掉末尾的空字符和空格
+    ''' </summary>
+    Public Function stringFromConfig(ByVal cfg As BigConfig, ByVal start As Integer, ByVal count As Integer, ByVal flag As Boolean) As String
+        Dim b As New List(Of Byte)
+        For i As Integer = start To start + count - 1
+            Dim v As UInt16 = cfg.ConfigList(i).IndataValue
+            If flag Then
+                b.Add(v >> 8) : b.Add(v And &HFF)
+            Else
+                b.Add(v And &HFF) : b.Add(v >> 8)
+            End If
+        Next
+        Return Encoding.ASCII.GetString(b.ToArray).TrimEnd(ChrW(0), " "c)
+    End Function
+
+    ''' <summary>
+    ''' 字符串存入配置项：每个寄存器两个字符，低字节在前，不足补 0，超出截断
+    ''' </summary>
+    Public Sub string2Config(ByVal s As String, ByVal cfg As BigConfig, ByVal start As Integer, ByVal count As Integer)
+        Dim b() As Byte = Encoding.ASCII.GetBytes(s)
+        For i As Integer = 0 To count - 1
+            Dim lo As UInt16 = If(2 * i < b.Length, b(2 * i), 0)
+            Dim hi As UInt16 = If(2 * i + 1 < b.Length, b(2 * i + 1), 0)
+            cfg.ConfigList(start + i).IndataValue = (hi << 8) Or lo
+        Next
+    End Sub
 
 End Module

@@ -42,10 +42,10 @@ Public Class Frm_Battery
             EditConfig_13.CValue = BigConfig_Battery.ConfigList(8).IndataValue
 
             ' Temperatures are kept ×10 and may be negative (-20.0 ℃ is -200), so the stored word
-            ' goes through SharedFun.Cint16 here and SharedFun.Cuint16 on write; keep the two
+            ' goes through Common_HPE100_8.Cint16 here and Common_HPE100_8.Cuint16 on write; keep the two
             ' matched.
-            EditConfig_3.CValue = SharedFun.Cint16(BigConfig_Battery.ConfigList(9).IndataValue)
-            EditConfig_4.CValue = SharedFun.Cint16(BigConfig_Battery.ConfigList(10).IndataValue)
+            EditConfig_3.CValue = Common_HPE100_8.Cint16(BigConfig_Battery.ConfigList(9).IndataValue)
+            EditConfig_4.CValue = Common_HPE100_8.Cint16(BigConfig_Battery.ConfigList(10).IndataValue)
 
         Catch ex As Exception
             ' Values assigned before the failing index stay loaded; the rest keep their previous
@@ -66,8 +66,8 @@ Public Class Frm_Battery
 
         ' CShort throws OverflowException outside Int16, but the control range (-200 to 300) stays
         ' inside it.
-        BigConfig_Battery.ConfigList(9).IndataValue = SharedFun.Cuint16(CShort(EditConfig_3.CValue))
-        BigConfig_Battery.ConfigList(10).IndataValue = SharedFun.Cuint16(CShort(EditConfig_4.CValue))
+        BigConfig_Battery.ConfigList(9).IndataValue = Common_HPE100_8.Cuint16(CShort(EditConfig_3.CValue))
+        BigConfig_Battery.ConfigList(10).IndataValue = Common_HPE100_8.Cuint16(CShort(EditConfig_4.CValue))
 
     End Sub
     Private Sub Linguister()

@@ -1,5 +1,4 @@
-Imports SmartGen.Common
-
+Imports HPE100.Common
 ''' <summary>
 ''' The fields map to fixed slots of BigConfig_Protect.ConfigList. ReadValue and WriteValue must use
 ''' the same indices.

@@ -1,6 +1,5 @@
 Imports SmartGen
-Imports SmartGen.Common
-
+Imports HPE100.Common
 Public Class Frm_Module
     Const charSet As String = "0123456789"
     ''' <summary>

@@ -1,5 +1,5 @@
 Imports SmartGen
-Imports SmartGen.Common
+Imports HPE100.Common
 Imports SmartGen.SharedFun
 
 Partial Public Class Frm_Monitor
@@ -131,49 +131,49 @@ Partial Public Class Frm_Monitor
         Label61.Text = RealTimeData(36).ToString() & "mV"
         ' Bits 0 to 7 of BitData(12) pair in order with the cell voltages at RealTimeData 36 to
         ' 43. A set bit shows the marker label next to that cell (Label69 to Label76).
-        If BitByteN(BitData(12), 0) Then
+        If BitDataN(BitData(12), 0) Then
             Label69.Visible = True
         Else
             Label69.Visible = False
         End If
         Label62.Text = RealTimeData(37).ToString() & "mV"
-        If BitByteN(BitData(12), 1) Then
+        If BitDataN(BitData(12), 1) Then
             Label70.Visible = True
         Else
             Label70.Visible = False
         End If
         Label63.Text = RealTimeData(38).ToString() & "mV"
-        If BitByteN(BitData(12), 2) Then
+        If BitDataN(BitData(12), 2) Then
             Label71.Visible = True
         Else
             Label71.Visible = False
         End If
         Label64.Text = RealTimeData(39).ToString() & "mV"
-        If BitByteN(BitData(12), 3) Then
+        If BitDataN(BitData(12), 3) Then
             Label72.Visible = True
         Else
             Label72.Visible = False
         End If
         Label65.Text = RealTimeData(40).ToString() & "mV"
-        If BitByteN(BitData(12), 4) Then
+        If BitDataN(BitData(12), 4) Then
             Label73.Visible = True
         Else
             Label73.Visible = False
         End If
         Label66.Text = RealTimeData(41).ToString() & "mV"
-        If BitByteN(BitData(12), 5) Then
+        If BitDataN(BitData(12), 5) Then
             Label74.Visible = True
         Else
             Label74.Visible = False
         End If
         Label67.Text = RealTimeData(42).ToString() & "mV"
-        If BitByteN(BitData(12), 6) Then
+        If BitDataN(BitData(12), 6) Then
             Label75.Visible = True
         Else
             Label75.Visible = False
         End If
         Label68.Text = RealTimeData(43).ToString() & "mV"
-        If BitByteN(BitData(12), 7) Then
+        If BitDataN(BitData(12), 7) Then
             Label76.Visible = True
         Else
             Label76.Visible = False
@@ -199,25 +199,25 @@ Partial Public Class Frm_Monitor
             Button5.Visible = False
         End If
 
-        If BitByteN(BitData(11), 0) Then
+        If BitDataN(BitData(11), 0) Then
             PictureBoxIn1.Image = My.Resources.Green_Ulight
         Else
             PictureBoxIn1.Image = My.Resources.Gray_ULight
         End If
 
-        If BitByteN(BitData(11), 1) Then
+        If BitDataN(BitData(11), 1) Then
             PictureBoxIn2.Image = My.Resources.Green_Ulight
         Else
             PictureBoxIn2.Image = My.Resources.Gray_ULight
         End If
 
-        If BitByteN(BitData(11), 2) Then
+        If BitDataN(BitData(11), 2) Then
             PictureBox1.Image = My.Resources.Green_Ulight
         Else
             PictureBox1.Image = My.Resources.Gray_ULight
         End If
 
-        If BitByteN(BitData(11), 3) Then
+        If BitDataN(BitData(11), 3) Then
             PictureBox2.Image = My.Resources.Green_Ulight
         Else
             PictureBox2.Image = My.Resources.Gray_ULight
@@ -225,12 +225,12 @@ Partial Public Class Frm_Monitor
 
         ' These flags are read once so the same states drive both the indicator images and
         ' Linguister2.
-        Dim Out1 As Boolean = BitByteN(BitData(9), 3)
-        Dim Out2 As Boolean = BitByteN(BitData(9), 4)
-        Dim Out3 As Boolean = BitByteN(BitData(9), 5)
-        Dim Out6 As Boolean = BitByteN(BitData(11), 0)
-        Dim OutCompens As Boolean = BitByteN(BitData(9), 8)
-        Dim OutHeat As Boolean = BitByteN(BitData(10), 9)
+        Dim Out1 As Boolean = BitDataN(BitData(9), 3)
+        Dim Out2 As Boolean = BitDataN(BitData(9), 4)
+        Dim Out3 As Boolean = BitDataN(BitData(9), 5)
+        Dim Out6 As Boolean = BitDataN(BitData(11), 0)
+        Dim OutCompens As Boolean = BitDataN(BitData(9), 8)
+        Dim OutHeat As Boolean = BitDataN(BitData(10), 9)
 
         If Out1 Then
             PictureBox3.Image = My.Resources.Green_Ulight
@@ -254,7 +254,7 @@ Partial Public Class Frm_Monitor
         ' PictureBox7 show.
         Linguister2(Out1, Out2, Out3)
 
-        If BitByteN(BitData(10), 8) Then
+        If BitDataN(BitData(10), 8) Then
             PictureBox5.Image = My.Resources.开关_合
         Else
             PictureBox5.Image = My.Resources.开关_断

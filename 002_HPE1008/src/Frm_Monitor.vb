@@ -56,7 +56,7 @@ Partial Public Class Frm_Monitor
         ' 12). Each set bit shows the mark beside that cell's voltage.
         Me.Label61.Text = RealTimeDataPolling(index, 36) & "mV"
 
-        If BitByteN(BitDataPolling(index, 12), 0) Then
+        If BitDataN(BitDataPolling(index, 12), 0) Then
             Me.Label69.Visible = True
         Else
             Me.Label69.Visible = False
@@ -64,7 +64,7 @@ Partial Public Class Frm_Monitor
 
         Me.Label62.Text = RealTimeDataPolling(index, 37) & "mV"
 
-        If BitByteN(BitDataPolling(index, 12), 1) Then
+        If BitDataN(BitDataPolling(index, 12), 1) Then
             Me.Label70.Visible = True
         Else
             Me.Label70.Visible = False
@@ -72,7 +72,7 @@ Partial Public Class Frm_Monitor
 
         Me.Label63.Text = RealTimeDataPolling(index, 38) & "mV"
 
-        If BitByteN(BitDataPolling(index, 12), 2) Then
+        If BitDataN(BitDataPolling(index, 12), 2) Then
             Me.Label71.Visible = True
         Else
             Me.Label71.Visible = False
@@ -80,7 +80,7 @@ Partial Public Class Frm_Monitor
 
         Me.Label64.Text = RealTimeDataPolling(index, 39) & "mV"
 
-        If BitByteN(BitDataPolling(index, 12), 3) Then
+        If BitDataN(BitDataPolling(index, 12), 3) Then
             Me.Label72.Visible = True
         Else
             Me.Label72.Visible = False
@@ -88,28 +88,28 @@ Partial Public Class Frm_Monitor
 
 
         Me.Label65.Text = RealTimeDataPolling(index, 40) & "mV"
-        If BitByteN(BitDataPolling(index, 12), 4) Then
+        If BitDataN(BitDataPolling(index, 12), 4) Then
             Me.Label73.Visible = True
         Else
             Me.Label73.Visible = False
         End If
 
         Me.Label66.Text = RealTimeDataPolling(index, 41) & "mV"
-        If BitByteN(BitDataPolling(index, 12), 5) Then
+        If BitDataN(BitDataPolling(index, 12), 5) Then
             Me.Label74.Visible = True
         Else
             Me.Label74.Visible = False
         End If
 
         Me.Label67.Text = RealTimeDataPolling(index, 42) & "mV"
-        If BitByteN(BitDataPolling(index, 12), 6) Then
+        If BitDataN(BitDataPolling(index, 12), 6) Then
             Me.Label75.Visible = True
         Else
             Me.Label75.Visible = False
         End If
 
         Me.Label68.Text = RealTimeDataPolling(index, 43) & "mV"
-        If BitByteN(BitDataPolling(index, 12), 7) Then
+        If BitDataN(BitDataPolling(index, 12), 7) Then
             Me.Label76.Visible = True
         Else
             Me.Label76.Visible = False
@@ -144,26 +144,26 @@ Partial Public Class Frm_Monitor
         End If
 
         ' Bits 0 to 3 of register 11 drive the first four lamps: green when set, gray when clear.
-        If BitByteN(BitDataPolling(index, 11), 0) Then
+        If BitDataN(BitDataPolling(index, 11), 0) Then
             Me.PictureBoxIn1.Image = My.Resources.Green_Ulight
         Else
             Me.PictureBoxIn1.Image = My.Resources.Gray_ULight
         End If
 
-        If BitByteN(BitDataPolling(index, 11), 1) Then
+        If BitDataN(BitDataPolling(index, 11), 1) Then
             Me.PictureBoxIn2.Image = My.Resources.Green_Ulight
         Else
             Me.PictureBoxIn2.Image = My.Resources.Gray_ULight
         End If
 
 
-        If BitByteN(BitDataPolling(index, 11), 2) Then
+        If BitDataN(BitDataPolling(index, 11), 2) Then
             Me.PictureBox1.Image = My.Resources.Green_Ulight
         Else
             Me.PictureBox1.Image = My.Resources.Gray_ULight
         End If
 
-        If BitByteN(BitDataPolling(index, 11), 3) Then
+        If BitDataN(BitDataPolling(index, 11), 3) Then
             Me.PictureBox2.Image = My.Resources.Green_Ulight
         Else
             Me.PictureBox2.Image = My.Resources.Gray_ULight
@@ -180,12 +180,12 @@ Partial Public Class Frm_Monitor
 
         ' The later lamp flags come from bits of registers 9, 10 and 11 rather than one register.
         ' Each bit number must match its own register.
-        bIn3 = BitByteN(BitDataPolling(index, 9), 3)
-        bIn4 = BitByteN(BitDataPolling(index, 9), 4)
-        bIn5 = BitByteN(BitDataPolling(index, 9), 5)
-        bIn6 = BitByteN(BitDataPolling(index, 11), 0)
-        bIn7 = BitByteN(BitDataPolling(index, 9), 8)
-        bOut1 = BitByteN(BitDataPolling(index, 10), 9)
+        bIn3 = BitDataN(BitDataPolling(index, 9), 3)
+        bIn4 = BitDataN(BitDataPolling(index, 9), 4)
+        bIn5 = BitDataN(BitDataPolling(index, 9), 5)
+        bIn6 = BitDataN(BitDataPolling(index, 11), 0)
+        bIn7 = BitDataN(BitDataPolling(index, 9), 8)
+        bOut1 = BitDataN(BitDataPolling(index, 10), 9)
 
         If bIn3 Then
             Me.PictureBox3.Image = My.Resources.Green_Ulight
@@ -234,7 +234,7 @@ Partial Public Class Frm_Monitor
 
 
         ' Bit 8 of register 10 chooses between the closed and open switch images.
-        If BitByteN(BitDataPolling(index, 10), 8) Then
+        If BitDataN(BitDataPolling(index, 10), 8) Then
             Me.PictureBox5.Image = My.Resources.开关_合 '输出刷新 开关
 
         Else

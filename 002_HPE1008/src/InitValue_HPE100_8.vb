@@ -109,8 +109,8 @@ Module InitValue_HPE100_8
         InitValue_Config_Protect(Mod_Enum_HPE100_8.Config_Protect.环境低温告警使能) = 1
         ' A negative constant cannot be assigned to a UInt16 slot directly, so the negative
         ' thresholds go through Cuint16.
-        InitValue_Config_Protect(Mod_Enum_HPE100_8.Config_Protect.环境低温告警) = SmartGen.SharedFun.Cuint16(-10)
-        InitValue_Config_Protect(Mod_Enum_HPE100_8.Config_Protect.环境低温保护) = SmartGen.SharedFun.Cuint16(-20)
+        InitValue_Config_Protect(Mod_Enum_HPE100_8.Config_Protect.环境低温告警) = Common_HPE100_8.Cuint16(-10)
+        InitValue_Config_Protect(Mod_Enum_HPE100_8.Config_Protect.环境低温保护) = Common_HPE100_8.Cuint16(-20)
         ' Ambient low temperature: protection -20, warning -10, recovery 0 above both.
         InitValue_Config_Protect(Mod_Enum_HPE100_8.Config_Protect.环境低温保护恢复) = 0
         InitValue_Config_Protect(Mod_Enum_HPE100_8.Config_Protect.环境高温告警使能) = 1
@@ -125,8 +125,8 @@ Module InitValue_HPE100_8
         InitValue_Config_Protect(Mod_Enum_HPE100_8.Config_Protect.充电低温告警使能) = 1
         ' Charge low temperature: warning 0, protection -10, return -1 between them.
         InitValue_Config_Protect(Mod_Enum_HPE100_8.Config_Protect.充电低温告警) = 0
-        InitValue_Config_Protect(Mod_Enum_HPE100_8.Config_Protect.充电低温保护) = SmartGen.SharedFun.Cuint16(-10)
-        InitValue_Config_Protect(Mod_Enum_HPE100_8.Config_Protect.充电低温保护恢复) = SmartGen.SharedFun.Cuint16(-1)
+        InitValue_Config_Protect(Mod_Enum_HPE100_8.Config_Protect.充电低温保护) = Common_HPE100_8.Cuint16(-10)
+        InitValue_Config_Protect(Mod_Enum_HPE100_8.Config_Protect.充电低温保护恢复) = Common_HPE100_8.Cuint16(-1)
         InitValue_Config_Protect(Mod_Enum_HPE100_8.Config_Protect.放电高温告警使能) = 1
         InitValue_Config_Protect(Mod_Enum_HPE100_8.Config_Protect.放电高温告警) = 50
         InitValue_Config_Protect(Mod_Enum_HPE100_8.Config_Protect.放电高温保护) = 65
@@ -135,8 +135,8 @@ Module InitValue_HPE100_8
         InitValue_Config_Protect(Mod_Enum_HPE100_8.Config_Protect.放电高温保护恢复) = 60
         InitValue_Config_Protect(Mod_Enum_HPE100_8.Config_Protect.放电低温告警使能) = 1
         InitValue_Config_Protect(Mod_Enum_HPE100_8.Config_Protect.放电低温告警) = 0
-        InitValue_Config_Protect(Mod_Enum_HPE100_8.Config_Protect.放电低温保护) = SmartGen.SharedFun.Cuint16(-20)
-        InitValue_Config_Protect(Mod_Enum_HPE100_8.Config_Protect.放电低温保护恢复) = SmartGen.SharedFun.Cuint16(-10)
+        InitValue_Config_Protect(Mod_Enum_HPE100_8.Config_Protect.放电低温保护) = Common_HPE100_8.Cuint16(-20)
+        InitValue_Config_Protect(Mod_Enum_HPE100_8.Config_Protect.放电低温保护恢复) = Common_HPE100_8.Cuint16(-10)
         InitValue_Config_Protect(Mod_Enum_HPE100_8.Config_Protect.低电量告警) = 5
         InitValue_Config_Protect(Mod_Enum_HPE100_8.Config_Protect.短路电流选择) = 1
 

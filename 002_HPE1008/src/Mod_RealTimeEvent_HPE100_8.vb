@@ -3,7 +3,7 @@ Imports System.Text
 Imports System.Timers
 Imports SmartGen
 Imports SmartGen.SharedFun
-Imports SmartGen.Common
+Imports HPE100.Common
 Imports SmartGen.Resources
 
 Module Mod_RealTimeEvent_HPE100_8
@@ -247,9 +247,9 @@ Module Mod_RealTimeEvent_HPE100_8
         record.EventETemp = GetMonitorValue(RealTimeData(57), 1) & "℃"
         ' Only Chinese gets Chinese state text. Every other language, Traditional included, gets
         ' "Open"/"Close".
-        record.ChargingMOS = IIf(BitByteN(RealTimeData(9), 3), If(Language = _Language.中文, "开启", "Open"), If(Language = _Language.中文, "关闭", "Close"))
-        record.DischargeMOS = IIf(BitByteN(RealTimeData(9), 4), If(Language = _Language.中文, "开启", "Open"), If(Language = _Language.中文, "关闭", "Close"))
-        record.HeatingState = IIf(BitByteN(RealTimeData(9), 8), If(Language = _Language.中文, "开启", "Open"), If(Language = _Language.中文, "关闭", "Close"))
+        record.ChargingMOS = IIf(BitDataN(RealTimeData(9), 3), If(Language = _Language.中文, "开启", "Open"), If(Language = _Language.中文, "关闭", "Close"))
+        record.DischargeMOS = IIf(BitDataN(RealTimeData(9), 4), If(Language = _Language.中文, "开启", "Open"), If(Language = _Language.中文, "关闭", "Close"))
+        record.HeatingState = IIf(BitDataN(RealTimeData(9), 8), If(Language = _Language.中文, "开启", "Open"), If(Language = _Language.中文, "关闭", "Close"))
 
 
         realTimeList.Add(record)

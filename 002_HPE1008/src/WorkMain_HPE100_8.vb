@@ -1,6 +1,6 @@
 Imports NorleNix.SharedFun
 Imports System.IO.File
-Imports NorleNix.Common
+Imports HPE100.Common
 Module WorkMain_HPE100_8
     ''' <summary>
     ''' 主循环
@@ -126,11 +126,11 @@ Module WorkMain_HPE100_8
 
                         ' Bit 3 is tested first, then bit 1, then bit 2. The first bit set decides
                         ' AlarmType, so a bit-3 alarm hides the other two.
-                        If BitByteN(BitData(0), 3) Then
+                        If BitDataN(BitData(0), 3) Then
                             AlarmType = _AlarmType.Common
-                        ElseIf BitByteN(BitData(0), 1) Then
+                        ElseIf BitDataN(BitData(0), 1) Then
                             AlarmType = _AlarmType.Warning
-                        ElseIf BitByteN(BitData(0), 2) Then
+                        ElseIf BitDataN(BitData(0), 2) Then
                             AlarmType = _AlarmType.Shutdown
                         Else
                             AlarmType = _AlarmType.DefaultValue
@@ -511,7 +511,7 @@ Module WorkMain_HPE100_8
 
 
                     '从原始--主要是单片机手动配置
-                    If Not EnterInBOOT(ModAddr, 9, &H20000000, 0, 0, 0, Nothing) Then
+                    If Not ReadWritePic(ModAddr, 9, &H20000000, 0, 0, 0, Nothing) Then
                         WorkNum = 0
                         ComCmd.ReadyUpDate = False
                         MsgBox(Info(info_Text.升级失败), vbInformation, ModName)
@@ -519,7 +519,7 @@ Module WorkMain_HPE100_8
                     End If
 
                     '判断进入BOOT状态是否成功
-                    EnterInBOOT(ModAddr, 9, &H20000000, 1, 0, 0, Nothing)
+                    ReadWritePic(ModAddr, 9, &H20000000, 1, 0, 0, Nothing)
                     ' Only baud rate, parity and stop bits are changed for the boot loader. The
                     ' top of the next cycle sets the baud rate and stop bits back to the
                     ' configured values.
@@ -555,12 +555,12 @@ Module WorkMain_HPE100_8
                     Raise_Ev_SetBarValue(95)
                     '成功后，自动发送程序重启命令
                     '从原始--主要是单片机手动配置
-                    If Not EnterInBOOT(ModAddr, 9, &H20000000, 0, 0, 0, Nothing) Then
+                    If Not ReadWritePic(ModAddr, 9, &H20000000, 0, 0, 0, Nothing) Then
                         WorkNum = 0
                         ComCmd.ReadyUpDate = False
                         Exit Select
                     End If
-                    EnterInBOOT(ModAddr, 9, &H20000000, 1, 0, 0, Nothing)
+                    ReadWritePic(ModAddr, 9, &H20000000, 1, 0, 0, Nothing)
 
 
                     '先还原波特率

@@ -1,0 +1,7 @@
+''' <summary>
+''' 页面（待完成）
+''' </summary>
+Public Class Frm_Communication
+    Inherits System.Windows.Forms.Form
+
+End Class
