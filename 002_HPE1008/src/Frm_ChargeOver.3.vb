@@ -246,48 +246,45 @@ Partial Public Class Frm_ChargeOver
     End Sub
     ''' <summary>
     ''' Disabling the panel disables every control inside it, so the alarm's settings can't be
-    ''' edited while the alarm is off. This Sub has no Handles clause, so it runs only if attached
-    ''' with AddHandler. CheckedChanged fires only when Checked changes, so this does not set the
-    ''' panel's starting state.
+    ''' edited while the alarm is off. CheckedChanged fires only when Checked changes, so this does
+    ''' not set the panel's starting state.
     ''' </summary>
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
         Panel3.Enabled = CheckBox1.Checked
     End Sub
 
     ''' <summary>
-    ''' Same rule as CheckBox1, for Panel5; also has no Handles clause.
+    ''' Same rule as CheckBox1, for Panel5.
     ''' </summary>
-    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.CheckedChanged
         Panel5.Enabled = CheckBox2.Checked
     End Sub
 
     ''' <summary>
-    ''' Same rule as CheckBox1, for Panel7; also has no Handles clause.
+    ''' Same rule as CheckBox1, for Panel7.
     ''' </summary>
-    Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox3.CheckedChanged
         Panel7.Enabled = CheckBox3.Checked
     End Sub
 
     ''' <summary>
-    ''' Same rule as CheckBox1, for Panel9; also has no Handles clause.
+    ''' Same rule as CheckBox1, for Panel9.
     ''' </summary>
-    Private Sub CheckBox4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox4.CheckedChanged
         Panel9.Enabled = CheckBox4.Checked
     End Sub
     ''' <summary>
     ''' CheckBox6 drives Panel13 and CheckBox5 drives Panel11. These Subs appear out of numeric
-    ''' order, but each pairing follows the CheckBox n to Panel 2n+1 pattern. Neither Sub has a
-    ''' Handles clause.
+    ''' order, but each pairing follows the CheckBox n to Panel 2n+1 pattern.
     ''' </summary>
-    Private Sub CheckBox6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox6.CheckedChanged
         Panel13.Enabled = CheckBox6.Checked
     End Sub
-    Private Sub CheckBox5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox5.CheckedChanged
         Panel11.Enabled = CheckBox5.Checked
     End Sub
     ''' <summary>
-    ''' From here on each handler carries a Handles clause, so it is attached when the form creates
-    ''' the control. The rule is otherwise the same as CheckBox1, for Panel15.
+    ''' Same rule as CheckBox1, for Panel15.
     ''' </summary>
     Private Sub CheckBox7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox7.CheckedChanged
         Panel15.Enabled = CheckBox7.Checked
@@ -339,17 +336,17 @@ Partial Public Class Frm_ChargeOver
     ''' Shows the setting as amperes in Label156: 150 × value / 100, with two decimals and an "A"
     ''' suffix. A value of 80 gives 150 × 80 / 100 = 120, shown as "120.00A"; 33.3 gives 49.95,
     ''' shown as "49.95A". Value is Decimal, so the product and quotient stay in decimal arithmetic.
-    ''' ToString("F2") uses the current culture, so the decimal separator can be a comma. This Sub
-    ''' has no Handles clause, and the label updates only when Value changes.
+    ''' ToString("F2") uses the current culture, so the decimal separator can be a comma. The label
+    ''' updates only when Value changes.
     ''' </summary>
-    Private Sub NumericUpDown30_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NumericUpDown30_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown30.ValueChanged
         Label156.Text = (150 * NumericUpDown30.Value / 100).ToString("F2") + "A"
     End Sub
 
     ''' <summary>
-    ''' Same conversion as NumericUpDown30, shown in Label157; no Handles clause.
+    ''' Same conversion as NumericUpDown30, shown in Label157.
     ''' </summary>
-    Private Sub NumericUpDown29_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NumericUpDown29_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown29.ValueChanged
         Label157.Text = (150 * NumericUpDown29.Value / 100).ToString("F2") + "A"
     End Sub
 
@@ -357,22 +354,22 @@ Partial Public Class Frm_ChargeOver
     ''' Same conversion, shown in Label158. Label numbers do not follow the NumericUpDown numbers,
     ''' so check the pairing by name before editing.
     ''' </summary>
-    Private Sub NumericUpDown27_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NumericUpDown27_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown27.ValueChanged
         Label158.Text = (150 * NumericUpDown27.Value / 100).ToString("F2") + "A"
     End Sub
 
     ''' <summary>
-    ''' Same conversion, shown in Label159; no Handles clause.
+    ''' Same conversion, shown in Label159.
     ''' </summary>
-    Private Sub NumericUpDown17_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NumericUpDown17_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown17.ValueChanged
         Label159.Text = (150 * NumericUpDown17.Value / 100).ToString("F2") + "A"
     End Sub
 
 
     ''' <summary>
-    ''' Same conversion, shown in Label161 rather than Label160; no Handles clause.
+    ''' Same conversion, shown in Label161 rather than Label160.
     ''' </summary>
-    Private Sub NumericUpDown13_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NumericUpDown13_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown13.ValueChanged
         Label161.Text = (150 * NumericUpDown13.Value / 100).ToString("F2") + "A"
     End Sub
 
@@ -387,8 +384,7 @@ Partial Public Class Frm_ChargeOver
     End Sub
 
     ''' <summary>
-    ''' Same conversion as NumericUpDown30, shown in Label164. Unlike the other converters, this one
-    ''' has a Handles clause.
+    ''' Same conversion as NumericUpDown30, shown in Label164.
     ''' </summary>
     Private Sub NumericUpDown53_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown53.ValueChanged
         Label164.Text = (150 * NumericUpDown53.Value / 100).ToString("F2") + "A"

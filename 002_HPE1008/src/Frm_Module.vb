@@ -347,5 +347,6 @@ Public Class Frm_Module
     End Sub
 
     Public Sub Set_Tip_Hide()
+        frm_Tip.Hide()
     End Sub
 End Class

@@ -1,0 +1,78 @@
+Imports System.IO
+Imports System.Reflection
+
+''' <summary>
+''' 测试用的公共部分：主窗口（程序本身的启动方式）、模块替身、消息框的自动关闭
+''' </summary>
+Public Module Fixtures
+
+    Private shellForm As Frm_Shell
+    Public Messages As New List(Of String)
+    Private WithEvents MsgTimer As New Timer With {.Interval = 100}
+    ''' <summary>
+    ''' 密码框出现时输入的密码（Nothing 为取消）
+    ''' </summary>
+    Public PasswordAnswer As String = Nothing
+
+    ''' <summary>
+    ''' 程序的主窗口，和程序启动时一样用 HPE100_8 创建（整个测试过程只有一个）
+    ''' </summary>
+    Public Function Shell() As Frm_Shell
+        If shellForm Is Nothing Then
+            shellForm = New Frm_Shell(New HPE100_8.HPE100_8("HPE100"))
+            shellForm.Show()
+            MsgTimer.Start()
+            Pump(300)
+        End If
+        Return shellForm
+    End Function
+
+    Public Sub Pump(ByVal ms As Integer)
+        Dim t = Date.Now.AddMilliseconds(ms)
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(5)
+        Loop While Date.Now < t
+    End Sub
+
+    ''' <summary>
+    ''' 打开树中某个键的页面（与点击树节点相同）
+    ''' </summary>
+    Public Function OpenPage(ByVal key As String) As Form
+        Shell()
+        Dim node = New TreeNode(key) With {.Name = key}
+        CurrentContr.TreeViewEvents(New TreeViewEventArgs(node))
+        Pump(100)
+        Return Common.fr
+    End Function
+
+    Public Function Field(Of T)(ByVal obj As Object, ByVal name As String) As T
+        Return CType(obj.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.IgnoreCase).GetValue(obj), T)
+    End Function
+
+    ''' <summary>
+    ''' 关闭程序弹出的消息框并记下文字；密码框按 PasswordAnswer 回答
+    ''' </summary>
+    Private Sub MsgTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles MsgTimer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name = "MessageBoxForm" Then
+                Dim fi = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                Messages.Add(If(fi IsNot Nothing, CStr(fi.GetValue(f)), f.Text))
+                f.Close()
+            ElseIf TypeOf f Is HPE100_8.InPW AndAlso f.Visible Then
+                Dim pw = CType(f, HPE100_8.InPW)
+                If PasswordAnswer Is Nothing Then
+                    pw.Cancel_Button.PerformClick()
+                Else
+                    pw.TextBox1.Text = PasswordAnswer
+                    pw.OK_Button.PerformClick()
+                End If
+            End If
+        Next
+    End Sub
+
+    Public Function TempFile(ByVal ext As String) As String
+        Return Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ext)
+    End Function
+
+End Module
