@@ -2,6 +2,7 @@
 # Builds everything and runs all tests under Mono (with Xvfb when there is no DISPLAY).
 # Prints the runner's summary and a last line "N passed, N failed".
 cd "$(dirname "$0")/.." || exit 1
+export HPE_REPO=$PWD
 export DOTNET_NOLOGO=1 DOTNET_CLI_TELEMETRY_OPTOUT=1
 dotnet build tests/HPE100.Tests/HPE100.Tests.vbproj -nologo -v q || exit 1
 dotnet build -c Release stubs/ModuleStandIn/ModuleStandIn.vbproj -nologo -v q || exit 1
