@@ -8,9 +8,10 @@ dotnet build tests/HPE100.Tests/HPE100.Tests.vbproj -nologo -v q || exit 1
 dotnet build -c Release stubs/ModuleStandIn/ModuleStandIn.vbproj -nologo -v q || exit 1
 gcc -shared -fPIC -o stubs/ptyshim.so stubs/ptyshim.c -ldl || exit 1
 if [ -z "$DISPLAY" ]; then
-    Xvfb :87 -screen 0 1600x1000x24 >/dev/null 2>&1 &
+    d=$((100 + $$ % 800))
+    Xvfb :$d -screen 0 1600x1000x24 >/dev/null 2>&1 &
     xvfb=$!
-    export DISPLAY=:87
+    export DISPLAY=:$d
     sleep 2
 fi
 runner=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe

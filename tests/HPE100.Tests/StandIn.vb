@@ -53,6 +53,8 @@ Public Class StandIn
         Disconnect()
         sh.ComboPort.Text = If(port, Me.Port)
         sh.ButtonConnect.PerformClick()
+        '连接后的第一个循环先清除命令标志，再对时
+        If Common.ComCmd.isOpen Then PumpUntil(Function() Common.CommOk)
         Return sh
     End Function
 
