@@ -16,7 +16,7 @@ if [ -z "$DISPLAY" ]; then
 fi
 runner=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
 log=$(mktemp)
-LD_PRELOAD=$PWD/stubs/ptyshim.so MONO_IOMAP=all mono "$runner" tests/HPE100.Tests/bin/Debug/net48/HPE100.Tests.dll -parallel none "$@" 2>&1 | tee "$log"
+XDG_DATA_HOME=$(mktemp -d) LD_PRELOAD=$PWD/stubs/ptyshim.so MONO_IOMAP=all mono "$runner" tests/HPE100.Tests/bin/Debug/net48/HPE100.Tests.dll -parallel none "$@" 2>&1 | tee "$log"
 [ -n "$xvfb" ] && kill $xvfb
 read total failed errors <<<"$(sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\).*/\1 \3 \2/p' "$log" | tail -1)"
 rm -f "$log"

@@ -13,6 +13,7 @@ Public Module Fixtures
     ''' 密码框出现时输入的密码（Nothing 为取消）
     ''' </summary>
     Public PasswordAnswer As String = Nothing
+    Private answered As Form
 
     ''' <summary>
     ''' 程序的主窗口，和程序启动时一样用 HPE100_8 创建（整个测试过程只有一个）
@@ -26,6 +27,14 @@ Public Module Fixtures
         End If
         Return shellForm
     End Function
+
+    Public Sub CloseShell()
+        If shellForm Is Nothing Then Exit Sub
+        MsgTimer.Stop()
+        shellForm.Close()
+        shellForm.Dispose()
+        shellForm = Nothing
+    End Sub
 
     Public Sub Pump(ByVal ms As Integer)
         Dim t = Date.Now.AddMilliseconds(ms)
@@ -61,11 +70,13 @@ Public Module Fixtures
                 f.Close()
             ElseIf TypeOf f Is HPE100_8.InPW AndAlso f.Visible Then
                 Dim pw = CType(f, HPE100_8.InPW)
-                If PasswordAnswer Is Nothing Then
-                    pw.Cancel_Button.PerformClick()
+                '按钮在计时器事件之外点击：其中的消息框要靠计时器关闭
+                If PasswordAnswer Is Nothing Or answered Is pw Then
+                    pw.BeginInvoke(New Action(AddressOf pw.Cancel_Button.PerformClick))
                 Else
+                    answered = pw
                     pw.TextBox1.Text = PasswordAnswer
-                    pw.OK_Button.PerformClick()
+                    pw.BeginInvoke(New Action(AddressOf pw.OK_Button.PerformClick))
                 End If
             End If
         Next
@@ -76,3 +87,18 @@ Public Module Fixtures
     End Function
 
 End Module
+
+''' <summary>
+''' 所有界面测试同属一个集合；结束时关闭主窗口（否则 Mono 在卸载时的终结器里释放控件会崩溃）
+''' </summary>
+<CollectionDefinition("UI")>
+Public Class UiCollection
+    Implements ICollectionFixture(Of UiFixture)
+End Class
+
+Public Class UiFixture
+    Implements IDisposable
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseShell()
+    End Sub
+End Class

@@ -17,6 +17,16 @@ Namespace My
             End Get
         End Property
 
+        ''' <summary>
+        ''' Mono 只正确保存改过的设置，其余写成空值，所以保存前把每项重新赋值一次
+        ''' </summary>
+        Public Overrides Sub Save()
+            For Each p As Global.System.Configuration.SettingsProperty In Me.Properties
+                Me(p.Name) = Me(p.Name)
+            Next
+            MyBase.Save()
+        End Sub
+
         <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("0")>
         Public Property Language() As Integer
             Get
