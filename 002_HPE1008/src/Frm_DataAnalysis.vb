@@ -84,5 +84,7 @@ Public Class Frm_DataAnalysis
         For Each h As String In Small
             DataGridView2.Columns.Add(h, h)
         Next
+        DataGridView1.Columns(1).Width = 140
+        DataGridView2.Columns(1).Width = 140
     End Sub
 End Class

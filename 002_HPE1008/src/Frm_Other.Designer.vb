@@ -45,7 +45,7 @@ Partial Class Frm_Other
         Me.GroupBox1.ForeColor = System.Drawing.Color.Blue
         Me.GroupBox1.Location = New System.Drawing.Point(17, 20)
         Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(783, 160)
+        Me.GroupBox1.Size = New System.Drawing.Size(783, 190)
         Me.GroupBox1.TabIndex = 0
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "单体压差大保护"
@@ -54,7 +54,7 @@ Partial Class Frm_Other
         '
         Me.CheckBox1.AutoSize = True
         Me.CheckBox1.Font = New System.Drawing.Font("宋体", 10.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.CheckBox1.Location = New System.Drawing.Point(9, 0)
+        Me.CheckBox1.Location = New System.Drawing.Point(20, 24)
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(160, 18)
         Me.CheckBox1.TabIndex = 1
@@ -67,8 +67,7 @@ Partial Class Frm_Other
         Me.Panel3.Controls.Add(Me.EditConfig_3)
         Me.Panel3.Controls.Add(Me.EditConfig_2)
         Me.Panel3.Controls.Add(Me.EditConfig_1)
-        Me.Panel3.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.Panel3.Location = New System.Drawing.Point(3, 22)
+        Me.Panel3.Location = New System.Drawing.Point(3, 46)
         Me.Panel3.Name = "Panel3"
         Me.Panel3.Size = New System.Drawing.Size(777, 135)
         Me.Panel3.TabIndex = 0
@@ -175,7 +174,7 @@ Partial Class Frm_Other
         Me.GroupBox2.Controls.Add(Me.EditConfig_5)
         Me.GroupBox2.Font = New System.Drawing.Font("宋体", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
         Me.GroupBox2.ForeColor = System.Drawing.Color.Blue
-        Me.GroupBox2.Location = New System.Drawing.Point(17, 190)
+        Me.GroupBox2.Location = New System.Drawing.Point(17, 220)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(783, 100)
         Me.GroupBox2.TabIndex = 1
@@ -234,7 +233,7 @@ Partial Class Frm_Other
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(820, 310)
+        Me.ClientSize = New System.Drawing.Size(820, 340)
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.GroupBox1)
         Me.Name = "Frm_Other"
