@@ -317,7 +317,6 @@ Public Class Frm_Shell
         My.Settings.StopBits = IIf(ComboStop.SelectedIndex = 1, StopBits.Two, StopBits.One)
         My.Settings.Parity = Math.Max(ComboParity.SelectedIndex, 0)
         My.Settings.StartUpdate = Common.StartUpdate
-        My.Settings.USBDevice = Common.USBDevice
         My.Settings.Save()
         If Common.COM.IsOpen Then Common.COM.Close()
     End Sub
