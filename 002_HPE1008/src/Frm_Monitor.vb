@@ -385,7 +385,7 @@ Partial Public Class Frm_Monitor
         End If
 
         If BitState(BitDataPolling(index, 5), 0) Then
-            list.Add(GetStr(UseStr.环境低温_保护))
+            list.Add(GetStr(UseStr.单体压差大_保护))
         End If
 
         If list.Count <> Me.ListBox2.Items.Count Then
