@@ -1,7 +1,8 @@
 ' Stand-in for the battery module (HPE100_8) that the configuration tool talks to; not the product.
 ' It answers the tool's Modbus RTU requests on its end of a socat pty pair and, when a second pty is
 ' given, serves the first module as 64-byte USB HID reports there. Replies come from ModuleState tables.
-' Usage: mono ModuleStandIn.exe SERIAL_PTY [USB_PTY] [--addr 1,2,3] [--password 318] [--firmware FILE]
+' Usage: mono ModuleStandIn.exe SERIAL_PTY [USB_PTY] [--addr 1,2,3] [--password 318] [--firmware FILE] [--state N]
+' (--state: 充放电状态, live value 7; 1 = standby, the default)
 Imports System.Collections.Generic
 Imports System.IO
 Imports System.Threading
@@ -16,6 +17,7 @@ Module Program
         Dim addrs As New List(Of Byte)
         Dim password As UShort = 318
         Dim firmware As String = Nothing
+        Dim state As Integer = -1
         Dim i = 0
         While i < args.Length
             Select Case args(i)
@@ -30,6 +32,9 @@ Module Program
                 Case "--firmware"
                     i += 1
                     firmware = args(i)
+                Case "--state"
+                    i += 1
+                    state = CInt(args(i))
                 Case Else
                     paths.Add(args(i))
             End Select
@@ -42,6 +47,7 @@ Module Program
         If addrs.Count = 0 Then addrs.Add(1)
         For Each a In addrs
             Modules(a) = New ModuleState(a, password, firmware)
+            If state >= 0 Then Modules(a).Write(130 + 7, CUShort(state))
         Next
         UsbModule = Modules(addrs(0))
 
