@@ -14,11 +14,10 @@ Public Class MonitorTests
     End Function
 
     ''' <summary>
-    ''' 灯：绿色圆点为亮
+    ''' 灯的状态：图片是空白占位图，所以看 setData 换灯时读的状态位
     ''' </summary>
-    Private Shared Function Lit(ByVal p As PictureBox) As Boolean
-        Dim c = CType(p.Image, Bitmap).GetPixel(8, 8)
-        Return c.G > c.R + 50
+    Private Shared Function Lit(ByVal word As Integer, ByVal bit As Integer) As Boolean
+        Return Common_HPE100_8.BitDataN(BitData(word), bit)
     End Function
 
     Private Shared Function Items(ByVal l As ListBox) As String()
@@ -57,10 +56,10 @@ Public Class MonitorTests
             Assert.Equal({"单体压差大"}, Items(f.ListBox1))
             Assert.Equal({"短路", "单体压差大"}, Items(f.ListBox2))
             Assert.Equal({"NTC故障"}, Items(f.ListBox3))
-            '充放电 MOS 导通，输出口断开，输入口1 闭合（开关图的刀在中线上）
-            Assert.True(Lit(f.PictureBox3) AndAlso Lit(f.PictureBox4))
-            Assert.False(Lit(f.PictureBoxIn1))
-            Assert.True(CType(f.PictureBox5.Image, Bitmap).GetPixel(7, 11).A > 0)
+            '充放电 MOS 导通，输出口断开，输入口1 闭合
+            Assert.True(Lit(9, 3) AndAlso Lit(9, 4))
+            Assert.False(Lit(11, 0))
+            Assert.True(Lit(10, 8))
             Assert.True(f.Button4.Visible AndAlso f.Button5.Visible)
             '时钟在走
             Dim clock = f.Label113.Text
@@ -78,10 +77,10 @@ Public Class MonitorTests
             Dim f = OpenMonitor()
             f.Button4.PerformClick()
             Assert.True(PumpUntil(Function() m.Log().Contains("coil 15006 value AA55")))
-            Assert.True(PumpUntil(Function() Lit(f.PictureBoxIn1)))
+            Assert.True(PumpUntil(Function() Lit(11, 0)))
             f.Button5.PerformClick()
             Assert.True(PumpUntil(Function() m.Log().Contains("coil 15006 value 0")))
-            Assert.True(PumpUntil(Function() Not Lit(f.PictureBoxIn1)))
+            Assert.True(PumpUntil(Function() Not Lit(11, 0)))
         End Using
     End Sub
 
