@@ -31,10 +31,7 @@ Public Class Frm_Shell
         ComboPort.Items.Add("USB")
         ComboPort.Text = Common.PortName
         ComboBaud.Items.AddRange(Bauds)
-        ComboBaud.SelectedIndex = Math.Max(Array.IndexOf(Bauds, CStr(Common._BaudRate)), 0)
         Linguister()
-        ComboStop.SelectedIndex = IIf(Common._StopBits = StopBits.Two, 1, 0)
-        ComboParity.SelectedIndex = Common._Parity Mod 3
         CurrentContr.LoadTree(TreeView1)
         ShowState()
     End Sub
@@ -212,6 +209,10 @@ Public Class Frm_Shell
             LabelModule.Text = ""
         End If
         LabelState.Text = s
+        '通讯参数可能在页面上改过
+        ComboBaud.SelectedIndex = Math.Max(Array.IndexOf(Bauds, CStr(Common._BaudRate)), 0)
+        ComboStop.SelectedIndex = IIf(Common._StopBits = StopBits.Two, 1, 0)
+        ComboParity.SelectedIndex = Common._Parity Mod 3
     End Sub
 
     Private Sub SetBarValue(ByVal value As Integer)
@@ -313,9 +314,9 @@ Public Class Frm_Shell
         Timer1.Stop()
         My.Settings.Language = Common.Language
         My.Settings.PortName = ComboPort.Text.Trim
-        My.Settings.BaudRate = Val(ComboBaud.Text)
-        My.Settings.StopBits = IIf(ComboStop.SelectedIndex = 1, StopBits.Two, StopBits.One)
-        My.Settings.Parity = Math.Max(ComboParity.SelectedIndex, 0)
+        My.Settings.BaudRate = Common._BaudRate
+        My.Settings.StopBits = Common._StopBits
+        My.Settings.Parity = Common._Parity
         My.Settings.StartUpdate = Common.StartUpdate
         My.Settings.Save()
         If Common.COM.IsOpen Then Common.COM.Close()
