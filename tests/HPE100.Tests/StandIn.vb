@@ -52,6 +52,9 @@ Public Class StandIn
         Dim sh = Shell()
         Disconnect()
         sh.ComboPort.Text = If(port, Me.Port)
+        sh.ComboBaud.SelectedItem = "9600"
+        sh.ComboStop.SelectedIndex = 0
+        sh.ComboParity.SelectedIndex = 0
         sh.ButtonConnect.PerformClick()
         '连接后的第一个循环先清除命令标志，再对时
         If Common.ComCmd.isOpen Then PumpUntil(Function() Common.CommOk)
