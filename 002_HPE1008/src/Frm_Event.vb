@@ -77,6 +77,7 @@ Public Class Frm_Event
         For Each rec In EventRecord
             AddRow(rec)
         Next
+        DataGridView1.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
     End Sub
 
     Private Sub AddRow(ByVal rec As _EventRecord)
