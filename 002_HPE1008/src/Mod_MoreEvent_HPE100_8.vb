@@ -1,11 +1,11 @@
 Imports HPE100.Common
 ''' <summary>
-''' 黑匣子记录：大记录（11000 起：总数、索引、每条 20 个寄存器）和小记录（12000 起：总数、索引、每条 10 个寄存器），
+''' 黑匣子记录：大记录（20000 起：总数、索引、每条 20 个寄存器）和小记录（24000 起：总数、索引、每条 10 个寄存器），
 ''' 读法和 ReadEventlog 一样，清除和 ClearEvent 一样（总数、索引写 0）。
 ''' </summary>
 Module Mod_MoreEvent_HPE100_8
-    Public Const MoreEventRecord_BigAddr As UInt16 = 11000
-    Public MoreEventRecord_SmallAddr As UInt16 = 12000
+    Public Const MoreEventRecord_BigAddr As UInt16 = 20000
+    Public MoreEventRecord_SmallAddr As UInt16 = 24000
 
     Structure _MoreEventRecord_Big
         Dim EventTime As String

@@ -125,12 +125,12 @@ Public Class EventTests
         Using m As New StandIn()
             Dim sh = m.Connect()
             Dim f = CType(OpenPage("History"), Frm_Event)
-            '替身的记录：200 条，索引 50（先清空与之重叠的另两个记录区）；记录 49、50、199 的类型改为序号 + 1（记录 0 的类型已是 1）
+            '替身的记录：200 条，索引 50；记录 49、50、199 的类型改为序号 + 1（记录 0 的类型已是 1）
             Dim cycle = Field(Of Timer)(sh, "_Timer1")
             cycle.Stop()
-            Dim addr() As Integer = {11000, 12000, 10000, 10001, 10002 + 49 * 42, 10002 + 50 * 42, 10002 + 199 * 42}
-            Dim value() As UShort = {0, 0, 200, 50, 50, 51, 200}
-            For i = 0 To 6
+            Dim addr() As Integer = {10000, 10001, 10002 + 49 * 42, 10002 + 50 * 42, 10002 + 199 * 42}
+            Dim value() As UShort = {200, 50, 50, 51, 200}
+            For i = 0 To 4
                 Assert.True(Common_HPE100_8.ReadWriteData(1, 6, addr(i), value(i)))
             Next
             cycle.Start()

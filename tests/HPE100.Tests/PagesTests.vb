@@ -95,8 +95,8 @@ Public Class PagesTests
 
             b.Button3.PerformClick()
             Assert.True(PumpUntil(Function() b.DataGridView1.Rows.Count = 0 AndAlso b.DataGridView2.Rows.Count = 0))
-            Assert.Contains("log 11000 cleared", m.Log())
-            Assert.Contains("log 12000 cleared", m.Log())
+            Assert.Contains("log 20000 cleared", m.Log())
+            Assert.Contains("log 24000 cleared", m.Log())
             Assert.True(PumpUntil(Function() Messages.Contains(Common_HPE100_8.Info(ParaSet_HPE100_8.info_Text.清除历史记录成功))))
             b.Button1.PerformClick()
             Assert.True(PumpUntil(Function() Messages.Count = 4))
