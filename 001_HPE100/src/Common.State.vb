@@ -137,6 +137,13 @@ Partial Public Class Common
         RaiseEvent Ev_SetBarValue(value)
     End Sub
 
+    '断开连接时通知（USB 连接关闭设备文件）
+    Public Shared Event Ev_LinkClosed()
+
+    Friend Shared Sub Raise_Ev_LinkClosed()
+        RaiseEvent Ev_LinkClosed()
+    End Sub
+
     '调试日志：写入公共数据目录下已存在的 Log.txt
     Public Shared Sub debugPrint(ByVal msg As String, Optional ByVal exceptionFlag As Boolean = False)
         System.Diagnostics.Debug.Print(msg)

@@ -165,6 +165,7 @@ Public Class Frm_Shell
         Common.ComCmd.isOpen = False
         Common.Com_Err = False
         If Common.COM.IsOpen Then Common.COM.Close()
+        Common.Raise_Ev_LinkClosed()
         ProgressBar1.Visible = False
         ShowState()
     End Sub

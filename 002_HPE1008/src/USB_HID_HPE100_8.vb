@@ -1,6 +1,6 @@
 ''' <summary>
 ''' USB 连接：经模块的 HID 设备文件（设置 USBDevice，Linux hidraw）收发 64 字节报告。
-''' 第一次使用时打开；读写失败或连接已断开时关闭，下次使用再打开。
+''' 第一次使用时打开；读写失败或断开连接时关闭，下次使用再打开。
 ''' </summary>
 Module USB_HID_HPE100_8
     Private Const 报告长度 As Integer = 64
@@ -15,11 +15,15 @@ Module USB_HID_HPE100_8
 
     Private Function 打开() As Boolean
         If Not Common.ComCmd.isOpen Then 关闭() : Return False
-        If fd < 0 Then fd = sys_open(Common.USBDevice, O_RDWR Or O_NONBLOCK) '读不阻塞
+        If fd < 0 Then
+            fd = sys_open(Common.USBDevice, O_RDWR Or O_NONBLOCK) '读不阻塞
+            If fd >= 0 Then AddHandler Common.Ev_LinkClosed, AddressOf 关闭
+        End If
         Return fd >= 0
     End Function
 
     Private Sub 关闭()
+        RemoveHandler Common.Ev_LinkClosed, AddressOf 关闭
         If fd >= 0 Then sys_close(fd)
         fd = -1
         已收.Clear()

@@ -20,8 +20,19 @@ Public Class UsbTests
             Assert.True(Common_HPE100_8.ReadWriteData(1, 6, 2301, 3520))
             Assert.True(Common_HPE100_8.ReadWriteData(1, 3, 2301, 1))
             Assert.Equal(3520, CInt(Define_HPE100_8.InData(0)))
+            '断开连接时关闭设备文件
+            Dim pts = Run("readlink", "-f " & m.UsbDev)
+            Assert.Contains(pts, Run("ls", "-l /proc/" & Process.GetCurrentProcess().Id & "/fd"))
+            StandIn.Disconnect()
+            Assert.DoesNotContain(pts, Run("ls", "-l /proc/" & Process.GetCurrentProcess().Id & "/fd"))
         End Using
     End Sub
+
+    Private Shared Function Run(ByVal cmd As String, ByVal args As String) As String
+        Using p = Process.Start(New ProcessStartInfo(cmd, args) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Return p.StandardOutput.ReadToEnd().Trim()
+        End Using
+    End Function
 
     <Fact>
     Public Sub ReadWriteData_MissingUsbDevice_FailsAtOnce()
