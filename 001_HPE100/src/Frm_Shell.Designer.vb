@@ -156,6 +156,7 @@ Partial Class Frm_Shell
         Me.LabelTop.Name = "LabelTop"
         Me.LabelTop.Size = New System.Drawing.Size(800, 28)
         Me.LabelTop.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LabelTop.UseMnemonic = False
         '
         'PanelState
         '

@@ -32,7 +32,7 @@ Public Class Frm_DateTime
             Label7.Text = "校验位"
             Button3.Text = "设置"
         Else
-            GroupBox1.Text = "Date & Time"
+            GroupBox1.Text = "Date && Time"
             Label1.Text = "Module Time"
             Label3.Text = "PC Time"
             Button1.Text = "Sync PC Time"
