@@ -22,7 +22,6 @@ Public Class Frm_Event2
             DataGridView1.Columns.Add(p.Name, item(i))
             i += 1
         Next
-        initTimer_RealTime()
         CheckBox1.Checked = isWriteFile
         Timer1.Start()
     End Sub

@@ -17,10 +17,6 @@ Public Class EventTests
         GC.WaitForPendingFinalizers()
     End Sub
 
-    Private Shared Function Text(ByVal t As ParaSet_HPE100_8.info_Text) As String
-        Return Common_HPE100_8.Info(t)
-    End Function
-
     ''' <summary>
     ''' 点“读取”，等主循环的提示
     ''' </summary>
@@ -49,7 +45,7 @@ Public Class EventTests
         Using m As New StandIn()
             m.Connect()
             Dim f = CType(OpenPage("History"), Frm_Event)
-            Assert.Equal(Text(ParaSet_HPE100_8.info_Text.读历史记录成功), ReadLog(f))
+            Assert.Equal(Txt(ParaSet_HPE100_8.info_Text.读历史记录成功), ReadLog(f))
             Assert.Equal(GetType(_EventRecord).GetFields().Length, f.DataGridView1.Columns.Count)
             Assert.Equal({"5", "4", "3", "2", "1"}, Column(f, "EventType"))
             '替身的记录 k 在 (5 - k) * 37 小时前
@@ -76,11 +72,11 @@ Public Class EventTests
             Messages.Clear()
             f.Button2.PerformClick()
             Assert.True(PumpUntil(Function() Messages.Count > 0))
-            Assert.Equal(Text(ParaSet_HPE100_8.info_Text.清除历史记录成功), Messages(0))
+            Assert.Equal(Txt(ParaSet_HPE100_8.info_Text.清除历史记录成功), Messages(0))
             Assert.Contains("log 10000 cleared", m.Log())
             Assert.Equal(0, f.DataGridView1.Rows.Count)
             '记录为空：ReadEventlog 留一条空记录，报告成功，表格为空
-            Assert.Equal(Text(ParaSet_HPE100_8.info_Text.读历史记录成功), ReadLog(f))
+            Assert.Equal(Txt(ParaSet_HPE100_8.info_Text.读历史记录成功), ReadLog(f))
             Assert.Single(EventRecord)
             Assert.Equal(0, f.DataGridView1.Rows.Count)
         End Using
@@ -106,7 +102,7 @@ Public Class EventTests
         Using m As New StandIn()
             m.Connect()
             Dim f = CType(OpenPage("History"), Frm_Event)
-            Dim failed = Text(ParaSet_HPE100_8.info_Text.读历史记录失败)
+            Dim failed = Txt(ParaSet_HPE100_8.info_Text.读历史记录失败)
             '读取已排队（case 2 已转到 case 7）时模块断开：case 7 报告失败
             Messages.Clear()
             f.Button1.PerformClick()
@@ -134,7 +130,7 @@ Public Class EventTests
                 Assert.True(Common_HPE100_8.ReadWriteData(1, 6, addr(i), value(i)))
             Next
             cycle.Start()
-            Assert.Equal(Text(ParaSet_HPE100_8.info_Text.读历史记录成功), ReadLog(f))
+            Assert.Equal(Txt(ParaSet_HPE100_8.info_Text.读历史记录成功), ReadLog(f))
             Dim type = Column(f, "EventType")
             Assert.Equal(200, type.Length)
             Assert.Equal({"50", "1", "200", "51"}, {type(0), type(49), type(50), type(199)})

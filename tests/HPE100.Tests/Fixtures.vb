@@ -55,6 +55,20 @@ Public Module Fixtures
         Return Common.fr
     End Function
 
+    ''' <summary>
+    ''' 程序提示信息的当前语言文字
+    ''' </summary>
+    Friend Function Txt(ByVal t As HPE100_8.ParaSet_HPE100_8.info_Text) As String
+        Return HPE100_8.Common_HPE100_8.Info(t)
+    End Function
+
+    ''' <summary>
+    ''' 调用页面的私有事件处理程序（控件隐藏或只在鼠标事件中触发时）
+    ''' </summary>
+    Public Sub CallHandler(ByVal f As Form, ByVal name As String)
+        f.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f, EventArgs.Empty})
+    End Sub
+
     Public Function Field(Of T)(ByVal obj As Object, ByVal name As String) As T
         Return CType(obj.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.IgnoreCase).GetValue(obj), T)
     End Function

@@ -7,19 +7,11 @@ Imports HPE100_8
 <Collection("UI")>
 Public Class LinkTests
 
-    Private Shared Function Txt(ByVal t As ParaSet_HPE100_8.info_Text) As String
-        Return Common_HPE100_8.Info(t)
-    End Function
-
     Private Shared Function Wait(ByVal text As String) As Boolean
         If PumpUntil(Function() Messages.Contains(text)) Then Return True
         Console.WriteLine("waited for " & text & ", got: " & String.Join(" | ", Messages))
         Return False
     End Function
-
-    Private Shared Sub Handler(ByVal f As Form, ByVal name As String)
-        f.GetType().GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {f, EventArgs.Empty})
-    End Sub
 
     Private Shared Function Writes(ByVal m As StandIn, ByVal prefix As String) As String()
         Return m.Log().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Where(Function(l) l.Contains(": write " & prefix)).ToArray()
@@ -132,13 +124,13 @@ Public Class LinkTests
             Dim mp = CType(OpenPage("Module"), Frm_Module)
             mp.ComboBox1.SelectedIndex = 1
             '这几个设置按钮在页面上是隐藏的（GroupBox1.Visible = False），直接调用它们的处理程序
-            Handler(mp, "Button1_Click")
+            CallHandler(mp, "Button1_Click")
             Assert.True(PumpUntil(Function() Writes(m, "2001").Any()))
             mp.ComboBox2.SelectedIndex = 1
-            Handler(mp, "Button2_Click")
+            CallHandler(mp, "Button2_Click")
             Assert.True(PumpUntil(Function() Writes(m, "2002").Any()))
             mp.ComboBox3.SelectedIndex = 2
-            Handler(mp, "Button3_Click")
+            CallHandler(mp, "Button3_Click")
             Assert.True(PumpUntil(Function() Writes(m, "2003").Any()))
             Assert.Equal({"addr 1: write 2001 = 1", "addr 1: write 2002 = 1", "addr 1: write 2003 = 2"}, Writes(m, "200").Select(Function(l) l.Trim()))
 

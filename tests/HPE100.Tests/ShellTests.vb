@@ -39,11 +39,10 @@ Public Class ShellTests
     <Fact>
     Public Sub ModulePage_PasswordShowHide_AndHeatModeTip()
         Dim m = CType(OpenPage("Module"), Frm_Module)
-        Dim click = GetType(Frm_Module).GetMethod("PictureBox1_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
         Dim before = m.TextBox1.PasswordChar
-        click.Invoke(m, {m, EventArgs.Empty})
+        CallHandler(m, "PictureBox1_Click")
         Assert.NotEqual(before, m.TextBox1.PasswordChar)
-        click.Invoke(m, {m, EventArgs.Empty})
+        CallHandler(m, "PictureBox1_Click")
         Assert.Equal(before, m.TextBox1.PasswordChar)
 
         m.ComboBox20.SelectedIndex = 0
