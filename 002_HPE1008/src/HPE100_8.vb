@@ -31,6 +31,13 @@ Public Class HPE100_8
 
     End Sub
 
+    ''' <summary>
+    ''' 升级成功后和连接时一样读取模块信息（BOOT 状态、名称、版本）；USB 连接时不读
+    ''' </summary>
+    Shared Sub New()
+        AddHandler UpdateSuccess, Sub() If Not USB_Com Then ReadMoudleInfo()
+    End Sub
+
     '加载控制器参数配置树目录
 
 

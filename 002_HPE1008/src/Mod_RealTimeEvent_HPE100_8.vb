@@ -23,6 +23,8 @@ Module Mod_RealTimeEvent_HPE100_8
             timer_RealTime = New System.Timers.Timer(1000)
             '到达时间的时候执行事件； 
             AddHandler timer_RealTime.Elapsed, AddressOf OnRealTimeEvent
+            '断开连接时和通讯失败一样停止记录
+            AddHandler Common.Ev_LinkClosed, AddressOf stopTimer_RealTime
             '设置是执行一次（false）还是一直执行(true)；
             timer_RealTime.AutoReset = True
 
@@ -247,9 +249,9 @@ Module Mod_RealTimeEvent_HPE100_8
         record.EventETemp = GetMonitorValue(RealTimeData(57), 1) & "℃"
         ' Only Chinese gets Chinese state text. Every other language, Traditional included, gets
         ' "Open"/"Close".
-        record.ChargingMOS = IIf(BitDataN(RealTimeData(9), 3), If(Language = _Language.中文, "开启", "Open"), If(Language = _Language.中文, "关闭", "Close"))
-        record.DischargeMOS = IIf(BitDataN(RealTimeData(9), 4), If(Language = _Language.中文, "开启", "Open"), If(Language = _Language.中文, "关闭", "Close"))
-        record.HeatingState = IIf(BitDataN(RealTimeData(9), 8), If(Language = _Language.中文, "开启", "Open"), If(Language = _Language.中文, "关闭", "Close"))
+        record.ChargingMOS = IIf(BitDataN(BitData(9), 3), If(Language = _Language.中文, "开启", "Open"), If(Language = _Language.中文, "关闭", "Close"))
+        record.DischargeMOS = IIf(BitDataN(BitData(9), 4), If(Language = _Language.中文, "开启", "Open"), If(Language = _Language.中文, "关闭", "Close"))
+        record.HeatingState = IIf(BitDataN(BitData(9), 8), If(Language = _Language.中文, "开启", "Open"), If(Language = _Language.中文, "关闭", "Close"))
 
 
         realTimeList.Add(record)

@@ -43,27 +43,33 @@ Public Class DateTimeTests
     End Sub
 
     <Fact>
-    Public Sub Upgrade_SendsTheWholeFile_ThroughCase12()
+    Public Sub Upgrade_SendsTheWholeFile_ThroughCase12_TwiceOnOneConnection()
         Using m As New StandIn()
             m.Connect()
-            Dim fw(999) As Byte
-            Call New Random(7).NextBytes(fw)
-            Dim bars As New List(Of Integer)
-            Dim h As Common.Ev_SetBarValueEventHandler = Sub(v) bars.Add(v)
-            AddHandler Common.Ev_SetBarValue, h
-            Try
-                Upgrade(fw)
-                Assert.True(PumpUntil(Function() Messages.Contains(Common_HPE100_8.Info(ParaSet_HPE100_8.info_Text.升级成功))))
-            Finally
-                RemoveHandler Common.Ev_SetBarValue, h
-            End Try
-            Assert.Equal(fw, File.ReadAllBytes(Path.Combine(m.Dir, "firmware.bin")))
-            Assert.Contains("restarted with a 1000-byte image", m.Log())
-            Assert.Equal(10, bars.First())
-            Assert.Equal(95, bars.Last())
-            Assert.Equal(bars.OrderBy(Function(v) v), bars)
-            Assert.Equal(9600, Common.COM.BaudRate)
-            Assert.False(Common.ComCmd.ReadyUpDate)
+            For Each size In {1000, 700}
+                Dim fw(size - 1) As Byte
+                Call New Random(size).NextBytes(fw)
+                Dim bars As New List(Of Integer)
+                Dim h As Common.Ev_SetBarValueEventHandler = Sub(v) bars.Add(v)
+                AddHandler Common.Ev_SetBarValue, h
+                Common.ContrMonitorSofVersion = ""
+                Try
+                    Upgrade(fw)
+                    Assert.True(PumpUntil(Function() Messages.Contains(Common_HPE100_8.Info(ParaSet_HPE100_8.info_Text.升级成功))))
+                Finally
+                    RemoveHandler Common.Ev_SetBarValue, h
+                End Try
+                Assert.Equal(fw, File.ReadAllBytes(Path.Combine(m.Dir, "firmware.bin")))
+                Assert.Contains("restarted with a " & size & "-byte image", m.Log())
+                Assert.Equal(10, bars.First())
+                Assert.Equal(95, bars.Last())
+                Assert.Equal(bars.OrderBy(Function(v) v), bars)
+                Assert.Equal(9600, Common.COM.BaudRate)
+                Assert.False(Common.ComCmd.ReadyUpDate)
+                '升级后重新读取的模块信息：不在 BOOT，状态栏显示版本
+                Assert.False(Common.IsBoot)
+                Assert.True(PumpUntil(Function() Shell().LabelModule.Text.EndsWith("V1.03")))
+            Next
         End Using
     End Sub
 

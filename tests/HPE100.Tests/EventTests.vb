@@ -149,7 +149,10 @@ Public Class EventTests
             Try
                 f.CheckBox1.Checked = True
                 f.Button1.PerformClick()
-                Assert.True(PumpUntil(Function() f.DataGridView1.Rows.Count >= n0 + 2, 5000))
+                '电流正负两种都出现；MOS 状态取状态字 9（充电、放电开启，加热关闭），与电流符号无关
+                Assert.True(PumpUntil(Function() realTimeList.Skip(n0).Select(Function(r) r.EventCurrent.StartsWith("-")).Distinct().Count() = 2, 20000))
+                Dim opened = If(Common.Language = Common._Language.Chinese, "开启", "Open"), closed = If(Common.Language = Common._Language.Chinese, "关闭", "Close")
+                Assert.All(realTimeList.Skip(n0).ToList(), Sub(r) Assert.Equal({opened, opened, closed}, {r.ChargingMOS, r.DischargeMOS, r.HeatingState}))
                 Assert.True(f.Button2.Enabled)
                 f.Button2.PerformClick()
                 Pump(1200)
@@ -187,6 +190,22 @@ Public Class EventTests
             Assert.Equal(n, realTimeList.Count)
             Assert.True(f.Button1.Enabled)
             Assert.False(f.Button2.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Realtime_Disconnect_StopsTheRows()
+        Using m As New StandIn()
+            m.Connect()
+            Dim f = CType(OpenPage("Realtime"), Frm_Event2)
+            f.Button1.PerformClick()
+            Assert.True(PumpUntil(Function() f.Button2.Enabled))
+            StandIn.Disconnect()
+            Pump(1200)
+            Dim n = realTimeList.Count
+            Pump(1500)
+            Assert.Equal(n, realTimeList.Count)
+            Assert.False(timer_RealTimeEnabled())
         End Using
     End Sub
 
