@@ -179,6 +179,12 @@ Public Class EditConfig_
         ShowValue()
     End Sub
 
+    'Mono 的数值框在文字被重设为相同内容后，把随后的一次输入当作自己的修改，离开时不取值；这里离开时按文字取值（与回车相同）
+    Private Sub NumValue_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumValue.Leave
+        Dim v As Decimal
+        If Decimal.TryParse(NumValue.Text, v) Then NumValue.Value = Math.Min(Math.Max(v, NumValue.Minimum), NumValue.Maximum)
+    End Sub
+
     Private Sub TrackValue_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackValue.Scroll
         _CValue = TrackValue.Value
         ShowValue()

@@ -33,6 +33,28 @@ Public Class PagesTests
         Assert.Equal(0, CInt(BigConfig_Module.ConfigList(2).IndataValue))
     End Sub
 
+    ''' <summary>
+    ''' 显示值与设计值相同的数值框里输入一位数字（与键入相同，经由数值框内的文本框），离开后 CValue 取输入值
+    ''' </summary>
+    <Fact>
+    Public Sub ModulePage_OneTypedDigit_IsKeptWhenTheFieldIsLeft()
+        OpenPage("Battery")
+        BigConfig_Module.ConfigList(32).IndataValue = 1
+        Try
+            Dim p = CType(OpenPage("Module"), Frm_Module)
+            Dim box = p.EditConfig_3.NumValue.Controls.OfType(Of TextBox)().First()
+            box.Focus()
+            box.Text = "7"
+            Shell().TreeView1.Focus()
+            Pump(100)
+            Assert.Equal(7L, p.EditConfig_3.CValue)
+            OpenPage("Battery")
+            Assert.Equal(7L, CType(OpenPage("Module"), Frm_Module).EditConfig_3.CValue)
+        Finally
+            BigConfig_Module.ConfigList(32).IndataValue = 1
+        End Try
+    End Sub
+
     <Fact>
     Public Sub DataAdjust_ShowsTheModulesCalibration_AndSetWritesOneValue()
         Using m As New StandIn()
