@@ -32,10 +32,10 @@ Public Class HPE100_8
     End Sub
 
     ''' <summary>
-    ''' 升级成功后和连接时一样读取模块信息（BOOT 状态、名称、版本）；USB 连接时不读
+    ''' 升级成功后和连接时一样读取模块信息（BOOT 状态、名称、版本）；USB 连接时不读，只清除 BOOT 状态
     ''' </summary>
     Shared Sub New()
-        AddHandler UpdateSuccess, Sub() If Not USB_Com Then ReadMoudleInfo()
+        AddHandler UpdateSuccess, Sub() If USB_Com Then IsBoot = False Else ReadMoudleInfo()
     End Sub
 
     '加载控制器参数配置树目录

@@ -42,10 +42,12 @@ Public Class DateTimeTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub Upgrade_SendsTheWholeFile_ThroughCase12_TwiceOnOneConnection()
+    <Theory, InlineData(Nothing), InlineData("USB")>
+    Public Sub Upgrade_SendsTheWholeFile_ThroughCase12_TwiceOnOneConnection(ByVal link As String)
         Using m As New StandIn()
-            m.Connect()
+            Shell() '主窗口打开时从设置读 USBDevice
+            Common.USBDevice = m.UsbDev
+            m.Connect(link)
             For Each size In {1000, 700}
                 Dim fw(size - 1) As Byte
                 Call New Random(size).NextBytes(fw)
@@ -66,9 +68,9 @@ Public Class DateTimeTests
                 Assert.Equal(bars.OrderBy(Function(v) v), bars)
                 Assert.Equal(9600, Common.COM.BaudRate)
                 Assert.False(Common.ComCmd.ReadyUpDate)
-                '升级后重新读取的模块信息：不在 BOOT，状态栏显示版本
+                '升级后不在 BOOT；串口重新读取模块信息，状态栏显示版本
                 Assert.False(Common.IsBoot)
-                Assert.True(PumpUntil(Function() Shell().LabelModule.Text.EndsWith("V1.03")))
+                If link Is Nothing Then Assert.True(PumpUntil(Function() Shell().LabelModule.Text.EndsWith("V1.03")))
             Next
         End Using
     End Sub
