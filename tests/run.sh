@@ -8,11 +8,13 @@ dotnet build tests/HPE100.Tests/HPE100.Tests.vbproj -nologo -v q || exit 1
 dotnet build -c Release stubs/ModuleStandIn/ModuleStandIn.vbproj -nologo -v q || exit 1
 gcc -shared -fPIC -o stubs/ptyshim.so stubs/ptyshim.c -ldl || exit 1
 if [ -z "$DISPLAY" ]; then
-    d=$((100 + $$ % 800))
-    Xvfb :$d -screen 0 1600x1000x24 >/dev/null 2>&1 &
+    # Xvfb picks a free display and writes its number to fd 3 once it accepts clients
+    dfile=$(mktemp)
+    Xvfb -displayfd 3 -screen 0 1600x1000x24 3>"$dfile" >/dev/null 2>&1 &
     xvfb=$!
-    export DISPLAY=:$d
-    sleep 2
+    for _ in $(seq 100); do [ -s "$dfile" ] && break; sleep 0.1; done
+    export DISPLAY=:$(head -1 "$dfile")
+    rm -f "$dfile"
 fi
 runner=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
 log=$(mktemp)
