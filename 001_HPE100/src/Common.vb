@@ -107,7 +107,7 @@ Partial Public Class Common
             End If
 
 
-            If (DataLeng > MaxDataLeng) And FunNum = 3 Then
+            If (DataLeng > MaxDataLeng) And (FunNum = 3 Or FunNum = 4) Then
                 AllMaxDataLeng = MaxDataLeng
             Else
                 AllMaxDataLeng = DataLeng
@@ -512,6 +512,7 @@ L1:
         Catch
             Com.DropDownWidth = MaxWidth
         End Try
+        g.Dispose()
     End Sub
 
     ''' <summary>

@@ -166,6 +166,7 @@ Public Class BigConfig
                     End If
                 Else
                     If Common.CancelFlag Then
+                        Common.CancelFlag = False
                         Return False
                     End If
                 End If

@@ -276,9 +276,9 @@ Error_Handler:
                 End If
             End If
 
-            ' Only function 3 is split. Example over serial at 9600 baud: DataLeng 250 goes out as
-            ' 120, 120 and 10 registers at offsets 0, 120 and 240.
-            If DataLeng > OnceMaxOne And FunNum = 3 Then
+            ' Only functions 3 and 4 are split. Example over serial at 9600 baud: DataLeng 250 goes
+            ' out as 120, 120 and 10 registers at offsets 0, 120 and 240.
+            If DataLeng > OnceMaxOne And (FunNum = 3 Or FunNum = 4) Then
                 InitialMaxNum = OnceMaxOne
             Else
                 InitialMaxNum = DataLeng
@@ -439,9 +439,9 @@ Error_Handler:
                 End If
                 Exit Do
             Loop
-            ' Single-frame functions stop here. ByteNum is cleared below so the next chunk's reply
-            ' length is recomputed: a final 10-register chunk expects 25 bytes.
-            If DataLeng <= OnceMaxOne Or FunNum = 1 Or FunNum = 5 Or FunNum = 6 Then '06指令不会进入
+            ' Single-frame functions and a failed chunk stop here. ByteNum is cleared below so the
+            ' next chunk's reply length is recomputed: a final 10-register chunk expects 25 bytes.
+            If Not Ok Or DataLeng <= OnceMaxOne Or FunNum = 1 Or FunNum = 5 Or FunNum = 6 Then '06指令不会进入
                 Exit Do
             End If
             DataIndex += OnceMaxOne
@@ -672,15 +672,15 @@ Error_Handler:
     End Function
 
     ''' <summary>
-    ''' If bit N1 of BitData(N) is set, the LED is shown. If it is clear, IsShow keeps the box as it
-    ''' is; otherwise the box is hidden.
+    ''' If bit N1 of BitData(N) is set, the LED is shown lit. If it is clear, IsShow keeps the box
+    ''' shown, unlit; otherwise the box is hidden.
     ''' </summary>
     Public Sub SetLed(ByVal N As UInt16, ByVal N1 As UInt16, ByRef Pic As PictureBox, Optional ByVal IsShow As Boolean = False)
         If BitState(BitData(N), N1) Then
             Pic.Visible = True
             Pic.Image = My.Resources.Green_Ulight
         ElseIf IsShow Then
-            Pic.Image = My.Resources.Green_Ulight
+            Pic.Image = My.Resources.Gray_ULight
         Else
             Pic.Visible = False
         End If
@@ -831,8 +831,8 @@ Error_Handler:
                             RemindFault1 &= Protect_C(Count1) & "、"
                         End If
                     Next
-                    ' Bits of register 7 continue the protection list at index 16.
-                    For Count1 = 0 To 1
+                    ' Bit 0 of register 7 continues the protection list at index 16.
+                    For Count1 = 0 To 0
                         If BitDataN(InData(7), Count1) Then
                             RemindFault1 &= Protect_C(Count1 + 16) & "、"
                         End If
@@ -861,7 +861,7 @@ Error_Handler:
                             RemindFault1 &= Protect_E(Count1) & "、"
                         End If
                     Next
-                    For Count1 = 0 To 1
+                    For Count1 = 0 To 0
                         If BitDataN(InData(7), Count1) Then
                             RemindFault1 &= Protect_E(Count1 + 16) & "、"
                         End If
@@ -1340,6 +1340,7 @@ Error_Handler:
         Catch ex As Exception
             Com.DropDownWidth = width
         End Try
+        g.Dispose()
     End Sub
     Public Function BitDataN(ByVal D As UInt16, ByVal d1 As UInt16) As Boolean
         ' The bit number is masked to 0–15, so 17 tests bit 1.
@@ -1356,7 +1357,7 @@ Error_Handler:
         If BitDataN(Bit, bit1) Then
             Pbox.Image = My.Resources.Green_Ulight
         Else
-            Pbox.Image = My.Resources.Green_Ulight
+            Pbox.Image = My.Resources.Gray_ULight
         End If
     End Sub
 

@@ -73,7 +73,6 @@ Public Class HPE100_8
                 node3.Add("TimeAdjust", "日期/时间及通讯设置")
 
                 node3 = Nothing
-            Case _Language.Turkey
 
             Case Else
 

@@ -36,9 +36,12 @@ Module Mod_RealTimeEvent_HPE100_8
     End Sub
 
     Public Sub disposeTimer_RealTime()
-        ' initTimer_RealTime must have run first, or timer_RealTime is Nothing here.
+        ' initTimer_RealTime must have run first, or timer_RealTime is Nothing here. Afterwards it
+        ' is Nothing again, so initTimer_RealTime makes a new timer.
         If timer_RealTime.Enabled Then timer_RealTime.Stop()
         timer_RealTime.Dispose()
+        RemoveHandler Common.Ev_LinkClosed, AddressOf stopTimer_RealTime
+        timer_RealTime = Nothing
     End Sub
 
     Public Sub startTimer_RealTime()

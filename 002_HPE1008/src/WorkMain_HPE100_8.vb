@@ -30,9 +30,13 @@ Module WorkMain_HPE100_8
             debugPrint("切换了_StopBit @@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@@", False)
         End If
 
-        ' These are read after the two corrections above, so they hold the configured baud rate
-        ' and stop bits plus the current parity. Case 12 switches the port to 115200 for the boot
-        ' loader and puts these back afterwards.
+        If COM.Parity <> _Parity Then
+            COM.Parity = _Parity
+        End If
+
+        ' These are read after the three corrections above, so they hold the configured baud
+        ' rate, stop bits and parity. Case 12 switches the port to 115200 for the boot loader and
+        ' puts these back afterwards.
         Dim FBoudRate As Integer = COM.BaudRate
         Dim FParity As Integer = COM.Parity
         Dim FStopBits As Integer = COM.StopBits
@@ -521,8 +525,7 @@ Module WorkMain_HPE100_8
                     '判断进入BOOT状态是否成功
                     ReadWritePic(ModAddr, 9, &H20000000, 1, 0, 0, Nothing)
                     ' Only baud rate, parity and stop bits are changed for the boot loader. The
-                    ' top of the next cycle sets the baud rate and stop bits back to the
-                    ' configured values.
+                    ' top of the next cycle sets them back to the configured values.
                     COM.BaudRate = 115200
                     COM.Parity = IO.Ports.Parity.None
                     COM.StopBits = IO.Ports.StopBits.One

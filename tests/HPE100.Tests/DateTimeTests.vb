@@ -24,7 +24,7 @@ Public Class DateTimeTests
     End Sub
 
     <Fact>
-    Public Sub LinkSettings_BaudAndStopBitsReachTheOpenPortAtTheNextCycle()
+    Public Sub LinkSettings_BaudStopBitsAndParityReachTheOpenPortAtTheNextCycle()
         Using m As New StandIn()
             m.Connect()
             Dim p = CType(OpenPage("TimeAdjust"), Frm_DateTime)
@@ -34,7 +34,7 @@ Public Class DateTimeTests
             p.ComboBox3.SelectedIndex = 2
             p.Button3.PerformClick()
             Assert.Equal(Parity.Even, Common._Parity)
-            Assert.True(PumpUntil(Function() Common.COM.BaudRate = 38400 And Common.COM.StopBits = StopBits.Two))
+            Assert.True(PumpUntil(Function() Common.COM.BaudRate = 38400 And Common.COM.StopBits = StopBits.Two And Common.COM.Parity = Parity.Even))
             '链路继续：模块时钟仍在走
             Dim s = RealTimeData(JianKong.实时时钟秒)
             Assert.True(PumpUntil(Function() RealTimeData(JianKong.实时时钟秒) <> s))
@@ -87,14 +87,17 @@ Public Class DateTimeTests
     End Sub
 
     <Fact>
-    Public Sub Upgrade_UnreadableFile_FailsWithoutSending()
+    Public Sub Upgrade_UnreadableFile_FailsWithoutSending_AndTheLinkSettingsComeBack()
         Using m As New StandIn()
             m.Connect()
+            Common._Parity = Parity.Even
             Messages.Clear()
             Common.StartUpdate = TempFile(".bin")
             Common.ComCmd.ReadyUpDate = True
             Assert.True(PumpUntil(Function() Messages.Contains(Common_HPE100_8.Info(ParaSet_HPE100_8.info_Text.升级失败))))
             Assert.False(File.Exists(Path.Combine(m.Dir, "firmware.bin")))
+            '进入 BOOT 时改成 115200、无校验；失败后下一个循环恢复设置
+            Assert.True(PumpUntil(Function() Common.COM.BaudRate = 9600 And Common.COM.Parity = Parity.Even))
         End Using
     End Sub
 

@@ -43,8 +43,13 @@ Public Class EventTests
     <Fact>
     Public Sub History_Read_ShowsTheStandInRecordsNewestFirst()
         Using m As New StandIn()
-            m.Connect()
+            Dim sh = m.Connect()
             Dim f = CType(OpenPage("History"), Frm_Event)
+            '记录 0 的寄存器 7 置位 0、1：保护表第 17 项是位 0，位 1 不在表中
+            Dim cycle = Field(Of Timer)(sh, "_Timer1")
+            cycle.Stop()
+            Assert.True(Common_HPE100_8.ReadWriteData(1, 6, 10002 + 7, 3))
+            cycle.Start()
             Assert.Equal(Txt(ParaSet_HPE100_8.info_Text.读历史记录成功), ReadLog(f))
             Assert.Equal(GetType(_EventRecord).GetFields().Length, f.DataGridView1.Columns.Count)
             Assert.Equal({"5", "4", "3", "2", "1"}, Column(f, "EventType"))
@@ -55,7 +60,7 @@ Public Class EventTests
             Dim zh = Common.Language = Common._Language.Chinese
             Dim none = If(zh, "无", "None")
             Assert.Equal({none, none, If(zh, Warn_C, Warn_E)(13) & "、", none, If(zh, Warn_C, Warn_E)(14) & "、"}, Column(f, "EventWarn1"))
-            Assert.Equal({none, If(zh, Protect_C, Protect_E)(16) & "、", none, If(zh, Protect_C, Protect_E)(6) & "、", none}, Column(f, "EventProtect1"))
+            Assert.Equal({none, If(zh, Protect_C, Protect_E)(16) & "、", none, If(zh, Protect_C, Protect_E)(6) & "、", If(zh, Protect_C, Protect_E)(16) & "、"}, Column(f, "EventProtect1"))
             Assert.Equal(If(zh, Fault_C, Fault_E)(2) & "、", Column(f, "EventFault1")(0))
             Assert.Equal({"26.34V", "26.38V", "26.42V", "26.46V", "26.50V"}, Column(f, "EventVolt"))
             Assert.Equal({"0.00A", "5.00A", "-8.00A", "0.00A", "-12.50A"}, Column(f, "EventCurrent"))
@@ -194,7 +199,7 @@ Public Class EventTests
     End Sub
 
     <Fact>
-    Public Sub Realtime_Disconnect_StopsTheRows()
+    Public Sub Realtime_Disconnect_StopsTheRows_AndADisposedTimerIsMadeAgain()
         Using m As New StandIn()
             m.Connect()
             Dim f = CType(OpenPage("Realtime"), Frm_Event2)
@@ -206,6 +211,13 @@ Public Class EventTests
             Pump(1500)
             Assert.Equal(n, realTimeList.Count)
             Assert.False(timer_RealTimeEnabled())
+            '释放定时器后再初始化、开始：记录重新开始
+            m.Connect()
+            disposeTimer_RealTime()
+            initTimer_RealTime()
+            startTimer_RealTime()
+            Assert.True(PumpUntil(Function() realTimeList.Count > 0, 5000))
+            stopTimer_RealTime()
         End Using
     End Sub
 

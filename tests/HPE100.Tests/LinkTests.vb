@@ -154,13 +154,16 @@ Public Class LinkTests
         Assert.Equal({&H84, &HA}, {Common.CRCL, Common.CRCH})
     End Sub
 
-    <Fact>
-    Public Sub ReadWriteData_SplitsAReadOfMoreThan120Registers()
+    <Theory, InlineData(3), InlineData(4)>
+    Public Sub ReadWriteData_SplitsAReadOfMoreThan120Registers(ByVal fun As Byte)
         Using m As New StandIn()
             OpenPortOnly(m.Port)
-            Assert.True(Common_HPE100_8.ReadWriteData(1, 3, 2200, 130))
+            Define_HPE100_8.InData = Nothing
+            Assert.True(Common_HPE100_8.ReadWriteData(1, fun, 2200, 130))
             Assert.Equal(130, Define_HPE100_8.InData.Length)
             Assert.Equal({1200, 3500}, {Define_HPE100_8.InData(1), Define_HPE100_8.InData(101)})
+            '外壳的读取（读模块信息用）同样分段
+            Assert.True(Common.ReadWriteData(1, fun, 2200, 130))
             Common.COM.Close()
         End Using
     End Sub

@@ -18,6 +18,10 @@ Public Class ShellTests
         Assert.Equal("Module", sh.TreeView1.Nodes(0).Text)
         Assert.Equal(1, HPE100.My.MySettings.Default.Language)
         Assert.IsType(Of Frm_Module)(Common.fr)
+        '设置中的其他语言（土耳其语）得到英文的树
+        Common.Language = Common._Language.Turkey
+        CurrentContr.LoadTree(sh.TreeView1)
+        Assert.Equal("Module", sh.TreeView1.Nodes(0).Text)
         sh.MenuChinese.PerformClick()
         Assert.Equal("模块配置", sh.TreeView1.Nodes(0).Text)
         Assert.Equal(0, HPE100.My.MySettings.Default.Language)
