@@ -1,4 +1,0 @@
-Partial Class Frm_ChargeOver
-    Inherits System.Windows.Forms.Form
-
-End Class
