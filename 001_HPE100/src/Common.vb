@@ -1,7 +1,6 @@
 Option Compare Text
 
 Imports System.Xml
-Imports NorleNix
 
 Partial Public Class Common
 

@@ -1,7 +1,6 @@
 Option Explicit On
 Option Strict On
 
-Imports SmartGen
 
 '控制器定义
 Module Define

@@ -2,7 +2,6 @@ Option Compare Text
 Option Explicit On
 Option Strict On
 
-Imports SmartGen
 
 Module ModCommon
 

@@ -1,4 +1,3 @@
-Imports SmartGen
 ''' <summary>
 ''' Fixed display text for the tool: baud-rate, stop-bit and parity choices, plus message strings in
 ''' three languages. Every array here is public and shared, so any code can change an entry at run

@@ -1,6 +1,3 @@
-Imports SmartGen
-Imports SmartGen.My.Resources
-
 ''' <summary>
 ''' One block of controller settings at consecutive addresses starting at Addr, with one Config per
 ''' address, kept in address order.

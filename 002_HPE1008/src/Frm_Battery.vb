@@ -1,5 +1,3 @@
-Imports SmartGen
-
 Public Class Frm_Battery
     Private unit As String
     ''' <summary>

@@ -1,5 +1,3 @@
-Imports SmartGen
-
 Partial Public Class Frm_ChargeOver
     Inherits System.Windows.Forms.Form
 

@@ -1,6 +1,3 @@
-Imports SmartGen
-Imports SmartGen.SharedFun
-
 ''' <summary>
 ''' 放电温度保护
 ''' </summary>

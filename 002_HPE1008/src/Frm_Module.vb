@@ -1,4 +1,3 @@
-Imports SmartGen
 Imports HPE100.Common
 Public Class Frm_Module
     Const charSet As String = "0123456789"

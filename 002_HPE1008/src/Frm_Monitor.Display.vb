@@ -1,6 +1,4 @@
-Imports SmartGen
 Imports HPE100.Common
-Imports SmartGen.SharedFun
 
 Partial Public Class Frm_Monitor
     Inherits System.Windows.Forms.Form

@@ -1,5 +1,3 @@
-Imports NorleNix.SharedFun
-Imports NorleNix
 Partial Public Class Frm_Monitor
     Inherits Form
 

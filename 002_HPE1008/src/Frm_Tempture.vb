@@ -1,6 +1,3 @@
-Imports SmartGen
-Imports SmartGen.SharedFun
-
 ''' <summary>
 ''' Edits ConfigList entries 44-71 of BigConfig_Protect. Seven sections each have an alarm enable
 ''' and three temperature thresholds.

@@ -1,5 +1,3 @@
-Imports SmartGen
-Imports SmartGen.My.Resources
 Imports System.Math
 
 ''' <summary>

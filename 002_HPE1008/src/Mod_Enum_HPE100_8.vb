@@ -1,5 +1,4 @@
 Imports System.Math
-Imports SmartGen.SharedFun
 ''' <summary>
 ''' In every enum here, member order is the index into the matching data or InitValue array.
 ''' Inserting or reordering a member shifts every later item.

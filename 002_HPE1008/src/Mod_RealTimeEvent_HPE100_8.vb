@@ -1,10 +1,7 @@
 Imports System.IO
 Imports System.Text
 Imports System.Timers
-Imports SmartGen
-Imports SmartGen.SharedFun
 Imports HPE100.Common
-Imports SmartGen.Resources
 
 Module Mod_RealTimeEvent_HPE100_8
 

@@ -1,4 +1,3 @@
-Imports NorleNix.SharedFun
 Imports System.IO.File
 Imports HPE100.Common
 Module WorkMain_HPE100_8
