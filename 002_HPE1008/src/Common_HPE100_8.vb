@@ -775,7 +775,7 @@ Error_Handler:
         Dim EventIndex As Short
         Dim ReadNum As Short
         Result = False
-        If Not (ReadWriteData(ModAddr, &H3, 10000, 2)) Then
+        If Not (ReadWriteData(ModAddr, &H3, EventAddr, 2)) Then
             Result = False
             Return Result
         End If
@@ -796,7 +796,7 @@ Error_Handler:
         Try
             For Count = 1 To ReadNum
                 ' Record k is read at 10002 + k * 42, so record 3 starts at 10128.
-                If Not ReadWriteDataHistory(ModAddr, &H3, 1, Count - 1, (10002), 42) Then
+                If Not ReadWriteDataHistory(ModAddr, &H3, 1, Count - 1, EventAddr + 2, 42) Then
                     Result = False
                     Return Result
                 End If
@@ -1126,11 +1126,11 @@ Error_Handler:
     ''' Clear_Event is raised only when both writes are acknowledged.
     ''' </summary>
     Public Function ClearEvent() As Boolean
-        If Not (ReadWriteData(0, 6, 10000, 0)) Then
+        If Not (ReadWriteData(0, 6, EventAddr, 0)) Then
             ClearEvent = False
             Exit Function
         End If
-        If Not (ReadWriteData(0, 6, 10001, 0)) Then
+        If Not (ReadWriteData(0, 6, EventAddr + 1, 0)) Then
             ClearEvent = False
             Exit Function
         End If

@@ -140,11 +140,11 @@ Public Class Frm_Tempture
     End Sub
 
     ''' <summary>
-    ''' Language 0 gives Chinese labels and 2 leaves the designer labels unchanged. Every other
-    ''' value gives English.
+    ''' Chinese gives Chinese labels and Taiwan leaves the designer labels unchanged. Every other
+    ''' language gives English.
     ''' </summary>
     Private Sub Linguister()
-        If Common.Language = 0 Then
+        If Common.Language = Common._Language.Chinese Then
             '中文简体
             GroupBox1.Text = "MOS高温保护"
             CheckBox1.Text = "MOS高温告警使能"
@@ -188,7 +188,7 @@ Public Class Frm_Tempture
             EditConfig_21.CName = "告警阈值"
             EditConfig_20.CName = "保护阈值"
             EditConfig_19.CName = "保护恢复"
-        ElseIf Common.Language = 2 Then
+        ElseIf Common.Language = Common._Language.Taiwan Then
         Else
             GroupBox1.Text = "MOS OverTemp Protect"
             CheckBox1.Text = "MOS OverTemp Alarm Enable"

@@ -216,17 +216,17 @@ Module WorkMain_HPE100_8
                     ' The coil address is 15000 + RemoteControl - 1, so RemoteControl = 1
                     ' addresses 15000. The value written depends on RemoteContorlFlag being 0, 2
                     ' or anything else.
-                    If Not ReadWriteData(ModAddr, 5, 15000 + ComCmd.RemoteControl - 1, 0, 0) Then
+                    If Not ReadWriteData(ModAddr, 5, Addr_05Info + ComCmd.RemoteControl - 1, 0, 0) Then
                         WorkNum = 0
                         Exit Select
                     End If
                 ElseIf RemoteContorlFlag = 2 Then 'ModFun_OnKey
-                    If Not ReadWriteData(ModAddr, 5, 15000 + ComCmd.RemoteControl - 1, &HAA55, 0) Then
+                    If Not ReadWriteData(ModAddr, 5, Addr_05Info + ComCmd.RemoteControl - 1, &HAA55, 0) Then
                         WorkNum = 0
                         Exit Select
                     End If
                 Else 'ModFun_OffKey
-                    If Not ReadWriteData(ModAddr, 5, 15000 + ComCmd.RemoteControl - 1, &HFF00, 0) Then
+                    If Not ReadWriteData(ModAddr, 5, Addr_05Info + ComCmd.RemoteControl - 1, &HFF00, 0) Then
                         WorkNum = 0
                         Exit Select
                     End If
