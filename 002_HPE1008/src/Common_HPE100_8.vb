@@ -1322,14 +1322,14 @@ Error_Handler:
         Dim g As Graphics
         Dim font As Font
         Dim vertscrollbarwidth As Integer
-        font = CType(Com.Font, System.Drawing.Font)
+        font = Com.Font
         g = Com.CreateGraphics()
         vertscrollbarwidth = IIf(Com.Items.Count > Com.MaxDropDownItems,
             System.Windows.Forms.SystemInformation.VerticalScrollBarWidth, 0)
         Try
             For Each strItem In Com.Items
                 If Not strItem Is Nothing Then
-                    Dim size As SizeF = g.MeasureString(CType(strItem.ToString().Trim(), String), font)
+                    Dim size As SizeF = g.MeasureString(strItem.Trim(), font)
                     newWidth = CType(size.Width + vertscrollbarwidth, Short)
                     If width < newWidth Then
                         width = newWidth

@@ -172,7 +172,7 @@ Module WorkMain_HPE100_8
                             ' succeeds, so a failed write retries the clock after the reset.
                             For i As Integer = 0 To JZDataBuf.Length - 1
                                 If JZDataBuf(i) <> &HFFFF Then
-                                    If Not ReadWriteData(ModAddr, 6, CInt(((0 + MonitorAddr + 80) And &HFFFF) + i), Cuint16(JZDataBuf(i)), 0) Then
+                                    If Not ReadWriteData(ModAddr, 6, ((MonitorAddr + 80) And &HFFFF) + i, Cuint16(JZDataBuf(i)), 0) Then
                                         WorkNum = 0
                                         Exit Select
                                     End If
@@ -440,7 +440,7 @@ Module WorkMain_HPE100_8
                 Else
                     For i As Integer = 0 To JZDataBuf.Length - 1
                         If JZDataBuf(i) <> &HFFFF Then
-                            If Not ReadWriteData(ModAddr, 6, CInt(ComCmd.WriteJZData And &HFFFF) + i, CUShort((JZDataBuf(i))), 0) Then
+                            If Not ReadWriteData(ModAddr, 6, CInt(ComCmd.WriteJZData And &HFFFF) + i, CUShort(JZDataBuf(i)), 0) Then
                                 WorkNum = 0
                                 ComCmd.WriteJZData = 0
                                 Exit Select
